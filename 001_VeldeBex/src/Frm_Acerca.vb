@@ -120,4 +120,16 @@ Public Class Frm_Acerca
             Me.Btn_Activar.Enabled = True
         End If
     End Sub
+
+    Private Sub Btn_Facebook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Facebook.Click
+        System.Diagnostics.Process.Start("http://links.example/a1")
+    End Sub
+
+    Private Sub Btn_Website_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Website.Click
+        System.Diagnostics.Process.Start("http://links.example/a2")
+    End Sub
+
+    Private Sub Btn_youtube_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_youtube.Click
+        System.Diagnostics.Process.Start("http://links.example/a3")
+    End Sub
 End Class

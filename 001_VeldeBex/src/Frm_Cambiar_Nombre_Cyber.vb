@@ -2,6 +2,7 @@ Public Class Frm_Cambiar_Nombre_Cyber
     Dim NohayBD As String = False
 
     Private Sub Frm_Cambiar_Nombre_Cyber_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Leer_Empresa()
     End Sub
 
     Private Sub Pnl_Titulo_MouseMove(sender As Object, e As MouseEventArgs) Handles Pnl_Titulo.MouseMove

@@ -205,18 +205,6 @@ salir:
         End If
     End Sub
 
-    Private Sub Btn_Facebook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        System.Diagnostics.Process.Start("http://links.example/a1")
-    End Sub
-
-    Private Sub Btn_Website_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        System.Diagnostics.Process.Start("http://links.example/a2")
-    End Sub
-
-    Private Sub Btn_youtube_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        System.Diagnostics.Process.Start("http://links.example/a3")
-    End Sub
-
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         System.Diagnostics.Process.Start("http://links.example/a4")
         System.Diagnostics.Process.Start("http://links.example/a5")

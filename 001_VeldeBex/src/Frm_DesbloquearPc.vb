@@ -28,7 +28,7 @@ Public Class Frm_DesbloquearPc
         Me.Close()
     End Sub
 
-    Private Sub lbl_titulo_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_titulo_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_titulo.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Utilidades.Mover_Formulario(Me)
         End If

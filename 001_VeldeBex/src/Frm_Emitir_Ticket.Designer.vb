@@ -463,6 +463,7 @@ Partial Class Frm_Emitir_Ticket
         Me.Controls.Add(Me.Pnl_Fondo)
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.KeyPreview = True
         Me.Name = "Frm_Emitir_Ticket"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Emitir Ticket"

@@ -126,6 +126,7 @@ Partial Class Frm_Pedido_Nros
         Me.Controls.Add(Me.Pnl_Titulo)
         Me.DoubleBuffered = True
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.KeyPreview = True
         Me.Name = "Frm_Pedido_Nros"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Pedidos Numeros"

@@ -238,6 +238,7 @@ Public Class Frm_Registrar_Productos
         Txt_Stock_Actual.Text = ""
         Txt_cant_emapque.Text = ""
         Pic_foto.Image = Nothing
+        EditarPro = False
     End Sub
     Sub Cargar_Productos()
         Dim Dtab As New DataTable
