@@ -174,8 +174,8 @@ Partial Public Class Frm_Principal
     End Sub
 
     ''' <summary>
-    ''' Same flow for PC "Cuatro". Here the resume path is taken only when the flag is "reiniciar",
-    ''' and it shows no message.
+    ''' Same flow for PC "Cuatro". Resume is taken when the flag is "Pausado", and it shows no
+    ''' message.
     ''' </summary>
     Private Sub Btn_startpc4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc4.Click
         Dim controllerTiempo As New Enviar_Comandos
@@ -204,7 +204,7 @@ Partial Public Class Frm_Principal
 
 
             '--------------- REINICIAR EL TIEMPO DE PC04 DESDE CERO -------------------------------------
-            If Banderita4 = "reiniciar" Then
+            If Banderita4 = "Pausado" Then
                 ' Resume: nothing is priced or recorded, and the counters are not reset.
                 controllerTiempo.Reiniciar_Tiempo("Cuatro")
                 Timer4.Start()
@@ -249,7 +249,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     ''' <summary>
-    ''' Same flow for PC "Cinco". Resume is taken only when the flag is "reiniciar".
+    ''' Same flow for PC "Cinco". Resume is taken when the flag is "Pausado".
     ''' </summary>
     Private Sub Btn_startpc5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc5.Click
         Dim controllerTiempo As New Enviar_Comandos
@@ -277,7 +277,7 @@ Partial Public Class Frm_Principal
 
 
             '--------------- REINICIAR EL TIEMPO DE PC05 DESDE CERO -------------------------------------
-            If Banderita5 = "reiniciar" Then
+            If Banderita5 = "Pausado" Then
                 ' Resume: nothing is priced or recorded, and the counters are not reset.
                 controllerTiempo.Reiniciar_Tiempo("Cinco")
                 Timer5.Start()

@@ -122,7 +122,7 @@ Partial Public Class Frm_Principal
     ''' </summary>
     Sub Limpiar_pc01()
 
-
+        chk_canldopc1.Checked = False
         ' Stopping the timer keeps the cleared clock at 00:00:00 instead of counting on from zero.
         Timer1.Stop()
         cantidad1.Text = ""
@@ -159,7 +159,7 @@ Partial Public Class Frm_Principal
     End Sub
     Sub Limpiar_pc02()
 
-
+        chk_canldopc2.Checked = False
         Timer2.Stop()
         cantidad2.Text = ""
         Panelpc2.BackColor = Color.Transparent
@@ -184,8 +184,8 @@ Partial Public Class Frm_Principal
 
     End Sub
     ''' <summary>
-    ''' Staff cancel for station 1. It does the same reset as Limpiar_pc01 and also unchecks
-    ''' chk_canldopc1; the pending order is not touched.
+    ''' Staff cancel for station 1. It does the same reset as Limpiar_pc01; the pending order is not
+    ''' touched.
     ''' </summary>
     Private Sub Btn_Anulrpc1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Anulrpc1.Click
 
@@ -226,7 +226,7 @@ Partial Public Class Frm_Principal
     End Sub
     Sub Limpiar_pc03()
 
-
+        chk_canldopc3.Checked = False
         Timer3.Stop()
         Cantidad3.Text = ""
         Panelpc3.BackColor = Color.Transparent
@@ -542,6 +542,54 @@ Partial Public Class Frm_Principal
 
         Dim xEnviar_comandos As New Enviar_Comandos()
         xEnviar_comandos.Cancelar_Computadora("Catorce")
+
+    End Sub
+    Sub Limpiar_Pc15()
+        chk_canldopc15.Checked = False
+        Timer15.Stop()
+        Cantidad15.Text = "" : Panelpc15.BackColor = Color.Transparent : nombrePc = "Quince" : Lbl_idreg_pc15.Text = "" : band15 = 0
+        Lbl_cro_pc15.Text = "00:00:00"
+        Lbl_HI_pc15.Text = "00:00:00" : Minuto15 = "0" : Segundo15 = "0" : Hora15 = "0" : Banderita15 = ""
+
+        lbl_Pc15_TotalMinuto.Text = "00"
+
+        Dim xEnviar_comandos As New Enviar_Comandos()
+        xEnviar_comandos.Cancelar_Computadora("Quince")
+
+    End Sub
+    Sub Limpiar_Pc16()
+        chk_canldopc16.Checked = False
+        Timer16.Stop()
+        Cantidad16.Text = "" : Panelpc16.BackColor = Color.Transparent : nombrePc = "Dieciseis" : Lbl_idreg_pc16.Text = "" : band16 = 0
+        Lbl_cro_pc16.Text = "00:00:00"
+        Lbl_HI_pc16.Text = "00:00:00" : Minuto16 = "0" : Segundo16 = "0" : Hora16 = "0" : Banderita16 = ""
+
+        lbl_Pc16_TotalMinuto.Text = "00"
+
+        Dim xEnviar_comandos As New Enviar_Comandos()
+        xEnviar_comandos.Cancelar_Computadora("Dieciseis")
+
+    End Sub
+    Private Sub Btn_Anulrpc15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Anulrpc15.Click
+        chk_canldopc15.Checked = False
+        Timer15.Stop()
+        Cantidad15.Text = "" : Panelpc15.BackColor = Color.Transparent : nombrePc = "Quince" : Lbl_idreg_pc15.Text = "" : band15 = 0
+        Lbl_cro_pc15.Text = "00:00:00"
+        Lbl_HI_pc15.Text = "00:00:00" : Minuto15 = "0" : Segundo15 = "0" : Hora15 = "0" : Banderita15 = ""
+
+        Dim xEnviar_comandos As New Enviar_Comandos()
+        xEnviar_comandos.Cancelar_Computadora("Quince")
+
+    End Sub
+    Private Sub Btn_Anulrpc16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Anulrpc16.Click
+        chk_canldopc16.Checked = False
+        Timer16.Stop()
+        Cantidad16.Text = "" : Panelpc16.BackColor = Color.Transparent : nombrePc = "Dieciseis" : Lbl_idreg_pc16.Text = "" : band16 = 0
+        Lbl_cro_pc16.Text = "00:00:00"
+        Lbl_HI_pc16.Text = "00:00:00" : Minuto16 = "0" : Segundo16 = "0" : Hora16 = "0" : Banderita16 = ""
+
+        Dim xEnviar_comandos As New Enviar_Comandos()
+        xEnviar_comandos.Cancelar_Computadora("Dieciseis")
 
     End Sub
 

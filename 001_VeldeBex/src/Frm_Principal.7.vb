@@ -7,6 +7,46 @@ Partial Public Class Frm_Principal
     ''' Pressing Enter in a station's amount box does the same as clicking that station's start
     ''' button. The KeyEventArgs is passed on as the click's EventArgs.
     ''' </summary>
+    Private Sub Cantidad1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cantidad1.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            Btn_startpc1_Click(sender, e)
+        End If
+    End Sub
+    Private Sub Cantidad2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cantidad2.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            Btn_startpc2_Click(sender, e)
+        End If
+    End Sub
+    Private Sub Cantidad3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Cantidad3.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            Btn_startpc3_Click(sender, e)
+        End If
+    End Sub
+    Private Sub Cantidad4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Cantidad4.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            Btn_startpc4_Click(sender, e)
+        End If
+    End Sub
+    Private Sub Cantidad5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Cantidad5.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            Btn_startpc5_Click(sender, e)
+        End If
+    End Sub
+    Private Sub Cantidad6_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Cantidad6.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            Btn_startpc6_Click(sender, e)
+        End If
+    End Sub
+    Private Sub Cantidad7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Cantidad7.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            Btn_startpc7_Click(sender, e)
+        End If
+    End Sub
+    Private Sub Cantidad8_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Cantidad8.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            Btn_startpc8_Click(sender, e)
+        End If
+    End Sub
     Private Sub Cantidad9_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Cantidad9.KeyDown
         If e.KeyCode = Keys.Enter Then
             Btn_startpc9_Click(sender, e)
@@ -46,6 +86,71 @@ Partial Public Class Frm_Principal
         If e.KeyCode = Keys.Enter Then
             Btn_startpc16_Click(sender, e)
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows the system time in the "00:00:00" form the entry-time labels take from it.
+    ''' </summary>
+    Private Sub Tmr_Hora_Sys_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tmr_Hora_Sys.Tick
+        Lbl_reloj_sys.Text = Now.ToString("HH:mm:ss")
+    End Sub
+
+    ''' <summary>
+    ''' The station words in station order, as the start buttons record them in nombrePc.
+    ''' </summary>
+    Private Nombres_Pc() As String = {"Uno", "Dos", "Tres", "Cuatro", "Cinco", "Seis", "Siete", "Ocho", "Nueve", "Diez", "Once", "Doce", "Trece", "Catorce", "Quince", "Dieciseis"}
+
+    ''' <summary>
+    ''' The open order code of station xPc, kept in its Lbl_idreg_pc label while its band is 1. A
+    ''' station with no open order gets the bad-news message and "".
+    ''' </summary>
+    Private Function Pedido_Abierto_Pc(ByVal xPc As Integer) As String
+        Dim xBand() As Integer = {band1, band2, band3, band4, band5, band6, band7, band8, band9, band10, band11, band12, band13, band14, band15, band16}
+        If xBand(xPc - 1) = 0 Then
+            Mostrar_Mensaje_Malo("La Cabina [" & xPc.ToString.PadLeft(2, "0"c) & "] no tiene un Pedido Abierto")
+            Return ""
+        End If
+        Return Controls.Find("Lbl_idreg_pc" & xPc, True)(0).Text
+    End Function
+
+    ''' <summary>
+    ''' Adds an extra product to the station's open order; the station number ends the button's
+    ''' name ("Btn_MasIngresopc7" is station 7).
+    ''' </summary>
+    Private Sub Btn_MasIngresopc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            Btn_MasIngresopc1.Click, Btn_MasIngresopc2.Click, Btn_MasIngresopc3.Click, Btn_MasIngresopc4.Click, Btn_MasIngresopc5.Click, Btn_MasIngresopc6.Click, _
+            Btn_MasIngresopc7.Click, Btn_MasIngresopc8.Click, Btn_MasIngresopc9.Click, Btn_MasIngresopc10.Click, Btn_MasIngresopc11.Click, Btn_MasIngresopc12.Click, _
+            Btn_MasIngresopc13.Click, Btn_MasIngresopc14.Click, Btn_MasIngresopc15.Click, Btn_MasIngresopc16.Click
+        Dim xPc As Integer = CInt(Mid(sender.Name, 17))
+        Dim xId_Ped As String = Pedido_Abierto_Pc(xPc)
+        If xId_Ped = "" Then Exit Sub
+        Frm_Add_Masdetalle.Txt_CodEdit.Text = xId_Ped
+        Frm_Add_Masdetalle.lbl_nompc.Text = Nombres_Pc(xPc - 1)
+        Frm_Add_Masdetalle.Mas_consumo = "Si"
+        Frm_Filtro_Smart.Show()
+        Frm_Add_Masdetalle.ShowDialog()
+        Frm_Filtro_Smart.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the station's open order to charge it. Frm_Ver_Consumo reads the order code in its
+    ''' Load, frees the station named in lbl_nroPc after the charge, and its time edit reads the
+    ''' minutes used and the hourly price.
+    ''' </summary>
+    Private Sub Btn_VerConsumopc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+            Btn_VerConsumopc1.Click, Btn_VerConsumopc2.Click, Btn_VerConsumopc3.Click, Btn_VerConsumopc4.Click, Btn_VerConsumopc5.Click, Btn_VerConsumopc6.Click, _
+            Btn_VerConsumopc7.Click, Btn_VerConsumopc8.Click, Btn_VerConsumopc9.Click, Btn_VerConsumopc10.Click, Btn_VerConsumopc11.Click, Btn_VerConsumopc12.Click, _
+            Btn_VerConsumopc13.Click, Btn_VerConsumopc14.Click, Btn_VerConsumopc15.Click, Btn_VerConsumopc16.Click
+        Dim xPc As Integer = CInt(Mid(sender.Name, 17))
+        Dim xId_Ped As String = Pedido_Abierto_Pc(xPc)
+        If xId_Ped = "" Then Exit Sub
+        Frm_Ver_Consumo.Lbl_Cod.Text = xId_Ped
+        Frm_Ver_Consumo.lbl_nroPc.Text = Nombres_Pc(xPc - 1)
+        Frm_Ver_Consumo.lbl_Cant_Mnts_Libre.Text = Controls.Find("lbl_Pc" & xPc.ToString.PadLeft(2, "0"c) & "_TotalMinuto", True)(0).Text
+        Frm_Ver_Consumo.lbl_costo_Internet.Text = Lbl_Precioxhora.Text
+        Frm_Filtro_Smart.Show()
+        Frm_Ver_Consumo.ShowDialog()
+        Frm_Filtro_Smart.Hide()
     End Sub
     ''' <summary>
     ''' The filter form is shown behind the modal dialog. ShowDialog blocks, so Hide runs only after
@@ -260,8 +365,8 @@ siguientePc2:
                     pc_num_status = "Dieciseis"
                 End If
 
-                ' The existence check uses Ruta_Folder, but the read uses the fixed public folder.
-                ' Both must name the same folder for the read to find the file.
+                ' The existence check uses Ruta_Folder and the read the fixed public folder: the
+                ' same folder.
                 If System.IO.File.Exists(Ruta_Folder.Trim.ToString & "\" & pc_num_status.Trim.ToString & "Status.txt") Then
                     strLine = My.Computer.FileSystem.ReadAllText("C:\Users\Public\VeldeBex\" & pc_num_status.ToString & "Status.txt")
                     If pc_num_status = "Uno" Then
@@ -424,9 +529,9 @@ siguientePc2:
         End Try
     End Sub
     ''' <summary>
-    ''' Overwrites PcChat.txt in Ruta_Folder with the "null[null" marker. Ruta_Folder must already
-    ''' hold the folder path. CreateDirectory does nothing when the folder exists, and CreateText
-    ''' replaces any existing file, so both branches leave the same one-line file.
+    ''' Overwrites PcChat.txt in Ruta_Folder with the "null[null" marker. CreateDirectory does
+    ''' nothing when the folder exists, and CreateText replaces any existing file, so both branches
+    ''' leave the same one-line file.
     ''' </summary>
     Sub Desviar_Mensajede_chat()
         Try

@@ -1,8 +1,6 @@
 Partial Public Class Frm_Principal
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function LockWorkStation Lib "user32.dll" () As Long
-
     Private Sub Bt_EnviarMensajePcClient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_EnviarMensajePcClient.Click
         ' Frm_Filtro_Smart is shown behind the modal dialog and hidden once ShowDialog returns.
         ' Keep Show before ShowDialog and Hide after it, or the filter will not cover the main
@@ -164,7 +162,7 @@ Partial Public Class Frm_Principal
 
     Private Sub Bt_CerrarCaja_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_CerrarCaja.Click
         If Systema_Activado = True Then
-            Frm_Filtro_Smart.Hide()
+            Frm_Filtro_Smart.Show()
             Frm_Cierre_Caja.ShowDialog()
             Frm_Filtro_Smart.Hide()
         Else

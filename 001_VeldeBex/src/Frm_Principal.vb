@@ -103,7 +103,7 @@ Partial Public Class Frm_Principal
 
     Dim parteuno As String
 
-    Dim Ruta_Folder As String
+    Dim Ruta_Folder As String = "C:\Users\Public\VeldeBex"
     Dim Ruta_Folder_File As String
 
     Private Seg_Status As Integer

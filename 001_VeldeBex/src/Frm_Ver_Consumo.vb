@@ -149,7 +149,7 @@ Public Class Frm_Ver_Consumo
                         o_E_Detalle_Pedido.Estado = "Cancelado"
                     End With
                     o_R_Pedido.RN_Agregar_Items_Detalle(o_E_Detalle_Pedido)
-                    Call o_R_Producto.RN_Descontar_Stock_Prodcto(o_E_Detalle_Pedido.Cod_Prodcto, o_E_Detalle_Pedido.Cantidad)
+                    Call Obj_R_Producto.RN_Descontar_Stock_Prodcto(o_E_Detalle_Pedido.Cod_Prodcto, o_E_Detalle_Pedido.Cantidad)
                 End With
             Next
             '^^^^^^^^  Inicio caja para resistro en la caja

@@ -4,7 +4,7 @@ Module Utilidades
     '-----------------------------------------------------------------------
     Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" _
             (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, _
-            ByRef lParam As Object) As Integer
+            ByVal lParam As Integer) As Integer
     Private Declare Function ReleaseCapture Lib "user32" () As Integer
     Private Const WM_NCLBUTTONDOWN As Integer = &HA1
     Private Const HTCAPTION As Integer = 2

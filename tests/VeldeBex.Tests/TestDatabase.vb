@@ -1,0 +1,22 @@
+''' <summary>
+''' The database the data layer opens, made fresh for a test: Documents\VeldeBex.accdb ($HOME under
+''' Mono, a temporary folder when tests/run.sh runs the tests) from the schema that ships with the data
+''' layer (VeldeBex.sql, copied beside the tests), and the connection file VeldeBex_BD.accdb beside the
+''' test host, which Mdl_Coneccion.Conectar reads for the methods that take their connection from it.
+''' </summary>
+Public Module TestDatabase
+    Public ReadOnly DatabaseFile As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "/VeldeBex.accdb"
+
+    Public Sub Reset()
+        File.Delete(DatabaseFile)
+        Dim schema As String = Path.Combine(Path.GetDirectoryName(New Uri(GetType(TestDatabase).Assembly.CodeBase).LocalPath), "VeldeBex.sql")
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & DatabaseFile)
+            cn.Open()
+            Using cmd As Mono.Data.Sqlite.SqliteCommand = cn.CreateCommand()
+                cmd.CommandText = File.ReadAllText(schema)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        File.WriteAllText(Application.StartupPath & "/VeldeBex_BD.accdb", "Provider=Microsoft.Ace.OLEDB.12.0;Data Source=" & DatabaseFile)
+    End Sub
+End Module
