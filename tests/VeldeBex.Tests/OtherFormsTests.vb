@@ -1,0 +1,72 @@
+Public Class OtherFormsTests
+    <Fact>
+    Public Sub Company_Form_Opens_With_The_Stored_Company()
+        TestDatabase.Reset()
+        Dim empresa As New Prj_Capa_Entidad.EN_Empresa With {.nombre_empre = "Cyber Sol", .ruc = "20123456789", .pais = "Peru", .celular = "987654321"}
+        Ui.Run(Sub() Call New Prj_Capa_Negocio.RN_Empresa().Rn_Actualizar_empresa(empresa))
+
+        Using f As New VeldeBex.Frm_Cambiar_Nombre_Cyber
+            Ui.Run(Sub() f.Show())
+            Assert.Equal("Cyber Sol", Ui.Find(Of TextBox)(f, "Txt_nombre_Empre").Text)
+            Assert.Equal("20123456789", Ui.Find(Of TextBox)(f, "Txt_ruc").Text)
+        End Using
+    End Sub
+
+    ''' <summary>Delivers a key press to a control as its window gets it from the keyboard.</summary>
+    Private Shared Sub Tecla(ByVal c As Control, ByVal k As Keys)
+        Dim m As Message = Message.Create(c.Handle, &H100, New IntPtr(k), IntPtr.Zero)
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {m})
+    End Sub
+
+    <Fact>
+    Public Sub Form_Keys_Reach_The_Form_While_A_Control_Has_Focus()
+        TestDatabase.Reset()
+        ' F1 on the ticket form starts a new order (Btn_Nuevo_Click) with the customer box focused.
+        Using ticket As New VeldeBex.Frm_Emitir_Ticket
+            Ui.Run(Sub() ticket.Show())
+            Tecla(Ui.Find(Of ComboBox)(ticket, "Cbo_Cliente"), Keys.F1)
+            Assert.False(Ui.Find(Of Button)(ticket, "Btn_Nuevo").Enabled)
+            Assert.True(Ui.Find(Of Button)(ticket, "Btn_Cobrar").Enabled)
+        End Using
+
+        ' Esc on the order-number dialog cancels it with its list focused.
+        Dim nros As New VeldeBex.Frm_Pedido_Nros With {.Tag = "A"}
+        Ui.Run(Sub() nros.ShowDialog(),
+               Function(f)
+                   Tecla(Ui.Find(Of ComboBox)(f, "Cbo_Id_Pedido"), Keys.Escape)
+                   Return True
+               End Function)
+        Assert.Equal("", nros.Tag)
+        nros.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub Product_Registered_After_An_Edit_Is_Inserted()
+        TestDatabase.Reset()
+        ' A product with a photo chosen from this machine's files.
+        Dim foto As String = Path.Combine(Path.GetDirectoryName(New Uri(GetType(OtherFormsTests).Assembly.CodeBase).LocalPath), "Sin foto.png")
+        Dim conFoto As New Prj_Capa_Entidad.EN_Producto With {.Cod_Prodcto = "PR-FOTO", .Nombre_Prodcto = "Galleta", .Precio_compra = 1, .Precio_venta = 1.5, .Stock_Actual = 5, .Cant_xEmpq = 1, .Imagen = foto}
+        Ui.Run(Sub() Call New Prj_Capa_Negocio.RN_Producto().RN_Registrar_Producto(conFoto))
+        Using f As New VeldeBex.Frm_Registrar_Productos
+            Ui.Run(Sub() f.Show())
+            Dim lista As ListView = Ui.Find(Of ListView)(f, "Lsv_Productos")
+            ' Edit that product (a double-click on the list), then save it.
+            lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "PR-FOTO").Selected = True
+            Ui.Run(Sub() GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lista, {New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)}))
+            Ui.Run(Sub() Ui.Find(Of Button)(f, "Btn_Guardar").PerformClick())
+
+            ' A new product afterwards goes to the register call, not to the modify call.
+            Ui.Find(Of Button)(f, "Btn_Nuevo").PerformClick()
+            Dim codigo As String = Ui.Find(Of TextBox)(f, "Txt_Id_Prodcto").Text
+            Ui.Find(Of TextBox)(f, "Txt_DEscripcion").Text = "Gaseosa"
+            Ui.Find(Of TextBox)(f, "Txt_Precio_compra").Text = "1"
+            Ui.Find(Of TextBox)(f, "Txt_Precio_Venta").Text = "2"
+            Ui.Find(Of TextBox)(f, "Txt_Stock_Actual").Text = "10"
+            Ui.Find(Of TextBox)(f, "Txt_cant_emapque").Text = "1"
+            Ui.Run(Sub() Ui.Find(Of Button)(f, "Btn_Guardar").PerformClick())
+
+            Assert.Contains(lista.Items.Cast(Of ListViewItem), Function(i) i.Text = codigo)
+            Assert.Equal(1, New Prj_Capa_Negocio.RN_Producto().RN_Leer_Productos_xCodigo(codigo).Rows.Count)
+        End Using
+    End Sub
+End Class
