@@ -132,7 +132,8 @@ Partial Public Class Frm_Principal
             en_pe1.Id_Ped = xCodigo_Reg
             en_pe1.Id_Cliente = "1"
             en_pe1.Hora_Ingreso = xHora_Ingreso
-            en_pe1.Fecha_Ped = dtp_Fecha_Ped.Text
+            ' The hidden picker's Value as a short date: under Mono a picker never shown has no Text.
+            en_pe1.Fecha_Ped = dtp_Fecha_Ped.Value.ToShortDateString
             en_pe1.Total_Ped = importetatal
             en_pe1.Id_Usu = "1"
             objbl1.RN_Agregar_Pedido(en_pe1)

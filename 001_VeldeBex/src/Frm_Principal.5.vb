@@ -58,7 +58,6 @@ Partial Public Class Frm_Principal
             Lbl_Cro_pc2.Text = "00:00:00"
             ' Only station two gives its buttons, chk_canldopc2 and cantidad2 back to the operator
             ' here; the other stations' handlers leave theirs as they are.
-            Btn_Stoppc2.Enabled = False
             Btn_startpc2.Enabled = True
             Btn_Anulrpc2.Enabled = False
             Me.cantidad2.Enabled = True
