@@ -11,7 +11,7 @@ int ReleaseCapture(void)
 }
 
 /* Windows: the window procedure's result; WM_NCLBUTTONDOWN, once handled, gives 0. */
-int SendMessageA(int hwnd, int msg, int wParam, void *lParam)
+int SendMessageA(int hwnd, int msg, int wParam, int lParam)
 {
     return 0;
 }
