@@ -43,8 +43,8 @@ Public Class OtherFormsTests
     <Fact>
     Public Sub Product_Registered_After_An_Edit_Is_Inserted()
         TestDatabase.Reset()
-        ' A product with a photo chosen from this machine's files.
-        Dim foto As String = Path.Combine(Path.GetDirectoryName(New Uri(GetType(OtherFormsTests).Assembly.CodeBase).LocalPath), "Sin foto.png")
+        ' A product with a photo chosen from this machine's files (the copy Reset puts beside the host).
+        Dim foto As String = Application.StartupPath & "/Sin foto.png"
         Dim conFoto As New Prj_Capa_Entidad.EN_Producto With {.Cod_Prodcto = "PR-FOTO", .Nombre_Prodcto = "Galleta", .Precio_compra = 1, .Precio_venta = 1.5, .Stock_Actual = 5, .Cant_xEmpq = 1, .Imagen = foto}
         Ui.Run(Sub() Call New Prj_Capa_Negocio.RN_Producto().RN_Registrar_Producto(conFoto))
         Using f As New VeldeBex.Frm_Registrar_Productos
