@@ -133,7 +133,7 @@ Public Class Frm_Agregar_Productos
 
             Item = Nothing
         Catch ex As Exception
-            PictureBox1.Load(Application.StartupPath & "\Sin foto.png")
+            PictureBox1.Load(IO.Path.Combine(Application.StartupPath, "Sin foto.png"))
         End Try
     End Sub
 

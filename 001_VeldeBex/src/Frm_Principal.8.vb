@@ -261,7 +261,7 @@ Partial Public Class Frm_Principal
         If Systema_Activado = True Then
             ' Only the first picker date is passed for the daily report. Fecha2 keeps any value
             ' left from an earlier range report.
-            Frm_visor_Caja.Fecha1 = dtp_Fecha_1.Text
+            Frm_visor_Caja.Fecha1 = dtp_Fecha_1.Value
             Frm_visor_Caja._Consulta = Frm_visor_Caja.xListaReportes.Reporte_caja_Diario
             Frm_visor_Caja.ShowDialog()
 

@@ -186,8 +186,8 @@ Public Class Frm_Registrar_Productos
         Catch ex As Exception
             ' Any failure to load the chosen file falls back to "Sin foto.png" in the startup
             ' folder, and that path is what gets saved.
-            Pic_foto.Load(Application.StartupPath + "\Sin foto.png")
-            Ruta_Foto = Application.StartupPath + "\Sin foto.png"
+            Pic_foto.Load(IO.Path.Combine(Application.StartupPath, "Sin foto.png"))
+            Ruta_Foto = IO.Path.Combine(Application.StartupPath, "Sin foto.png")
         End Try
     End Sub
     ''' <summary>
@@ -238,6 +238,7 @@ Public Class Frm_Registrar_Productos
         Txt_Stock_Actual.Text = ""
         Txt_cant_emapque.Text = ""
         Pic_foto.Image = Nothing
+        Ruta_Foto = ""
         EditarPro = False
     End Sub
     Sub Cargar_Productos()
@@ -286,7 +287,7 @@ Public Class Frm_Registrar_Productos
                 Pic_foto.Load(Ruta_Foto)
             End With
         Catch ex As Exception
-            Ruta_Foto = Application.StartupPath + "\Sin foto.png"
+            Ruta_Foto = IO.Path.Combine(Application.StartupPath, "Sin foto.png")
             Pic_foto.Load(Ruta_Foto)
         End Try
     End Sub

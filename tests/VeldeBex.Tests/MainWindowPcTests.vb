@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The PC jobs of the main window, through its buttons and boxes: start, pause and resume, an extra
-''' product, the consumption view and its cash charge, annulment, the status poll and expiry.
+''' product, the consumption view and its cash charge, annulment, the status poll and expiry, and the
+''' commands of the PC dialogs (lock, unlock, shut down, restart, log off).
 ''' </summary>
 Public Class MainWindowPcTests
 
@@ -10,7 +11,7 @@ Public Class MainWindowPcTests
     ''' The main window the other forms reach (My.Forms' Frm_Principal, as the program's main form
     ''' is), shown.
     ''' </summary>
-    Private Shared Function Principal() As VeldeBex.Frm_Principal
+    Friend Shared Function Principal() As VeldeBex.Frm_Principal
         Dim proyecto As Type = GetType(VeldeBex.Frm_Principal).Assembly.GetType("VeldeBex.My.MyProject")
         Dim formularios As Object = proyecto.GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
         Dim p As VeldeBex.Frm_Principal = formularios.GetType().GetProperty("Frm_Principal").GetValue(formularios)
@@ -247,6 +248,53 @@ Public Class MainWindowPcTests
             Pulsar(p, "Btn_Stoppc2")
             Assert.False(reloj2.Enabled)
             Assert.Equal("Stop", File.ReadAllText("C:/Users/Public/VeldeBex/PcDos.txt").TrimEnd())
+        Finally
+            p.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>A menu item of the main window, by its name.</summary>
+    Friend Shared Function Opcion(ByVal p As VeldeBex.Frm_Principal, ByVal nombre As String) As ToolStripMenuItem
+        Return GetType(VeldeBex.Frm_Principal).GetProperty(nombre, Privado).GetValue(p)
+    End Function
+
+    ''' <summary>
+    ''' Runs a board action that opens a PC dialog (lock, unlock, shut down), picks PC "Tres" there
+    ''' and accepts; gives the command that PcTres.txt then holds.
+    ''' </summary>
+    Private Shared Function Orden_Pc3(ByVal accion As Action) As String
+        Directory.CreateDirectory("C:/Users/Public/VeldeBex")
+        File.Delete("C:/Users/Public/VeldeBex/PcTres.txt")
+        Ui.Run(accion,
+               Function(f)
+                   If TypeOf f Is VeldeBex.Frm_Filtro_Smart Then Return True
+                   Ui.Find(Of ComboBox)(f, "cbo_nros_Pc").Text = "Tres"
+                   f.BeginInvoke(Sub() Ui.Find(Of Button)(f, "btn_Aceptar").PerformClick())
+                   Return True
+               End Function)
+        Return File.ReadAllText("C:/Users/Public/VeldeBex/PcTres.txt").TrimEnd()
+    End Function
+
+    <Fact>
+    Public Sub Pc3_Locked_And_Unlocked_From_The_Board()
+        TestDatabase.Reset()
+        Dim p = Principal()
+        Try
+            Assert.Equal("Bloquear", Orden_Pc3(Sub() Ui.Find(Of Button)(p, "Btn_bloquear").PerformClick()))
+            Assert.Equal("Des-Bloquear", Orden_Pc3(Sub() Ui.Find(Of Button)(p, "btn_Desbloquera").PerformClick()))
+        Finally
+            p.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Pc3_Shut_Down_Restarted_And_Logged_Off_From_The_Menu()
+        TestDatabase.Reset()
+        Dim p = Principal()
+        Try
+            Assert.Equal("Apagar", Orden_Pc3(Sub() Opcion(p, "Bt_ApagarPcCliente").PerformClick()))
+            Assert.Equal("RestarPc", Orden_Pc3(Sub() Opcion(p, "Bt_ReiniciarPcCliente").PerformClick()))
+            Assert.Equal("LogOff", Orden_Pc3(Sub() Opcion(p, "Bt_CerrarSecionPcCliente").PerformClick()))
         Finally
             p.Dispose()
         End Try

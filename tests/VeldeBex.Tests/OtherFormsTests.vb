@@ -51,8 +51,7 @@ Public Class OtherFormsTests
             Ui.Run(Sub() f.Show())
             Dim lista As ListView = Ui.Find(Of ListView)(f, "Lsv_Productos")
             ' Edit that product (a double-click on the list), then save it.
-            lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "PR-FOTO").Selected = True
-            Ui.Run(Sub() GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lista, {New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)}))
+            Doble_Clic(lista, "PR-FOTO")
             Ui.Run(Sub() Ui.Find(Of Button)(f, "Btn_Guardar").PerformClick())
 
             ' A new product afterwards goes to the register call, not to the modify call.
@@ -66,7 +65,28 @@ Public Class OtherFormsTests
             Ui.Run(Sub() Ui.Find(Of Button)(f, "Btn_Guardar").PerformClick())
 
             Assert.Contains(lista.Items.Cast(Of ListViewItem), Function(i) i.Text = codigo)
-            Assert.Equal(1, New Prj_Capa_Negocio.RN_Producto().RN_Leer_Productos_xCodigo(codigo).Rows.Count)
+            ' Saved with no photo picked, it takes none of the edited product's photo.
+            Dim guardado As DataTable = New Prj_Capa_Negocio.RN_Producto().RN_Leer_Productos_xCodigo(codigo)
+            Assert.Equal(1, guardado.Rows.Count)
+            Assert.Equal("", guardado.Rows(0)("IMAGEN"))
+        End Using
+    End Sub
+
+    ''' <summary>Opens a product of the list for editing, as a double-click on its row does.</summary>
+    Private Shared Sub Doble_Clic(ByVal lista As ListView, ByVal codigo As String)
+        lista.Items.Cast(Of ListViewItem).First(Function(i) i.Text = codigo).Selected = True
+        Ui.Run(Sub() GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(lista, {New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)}))
+    End Sub
+
+    <Fact>
+    Public Sub Product_Without_A_Photo_Opens_For_Editing_With_The_Placeholder()
+        TestDatabase.Reset()
+        Using f As New VeldeBex.Frm_Registrar_Productos
+            Ui.Run(Sub() f.Show())
+            Doble_Clic(Ui.Find(Of ListView)(f, "Lsv_Productos"), "001")
+
+            Assert.Equal({"001", "INTERNET"}, {Ui.Find(Of TextBox)(f, "Txt_Id_Prodcto").Text, Ui.Find(Of TextBox)(f, "Txt_DEscripcion").Text})
+            Assert.NotNull(Ui.Find(Of PictureBox)(f, "Pic_foto").Image)
         End Using
     End Sub
 End Class
