@@ -24,8 +24,8 @@ Public Class Crear_Id
 
         For i = 0 To 9
 
-            ' The upper bound of Next is exclusive, so cod is always 0 to 8.
-            cod = nRandom.Next(0, 9)
+            ' The upper bound of Next is exclusive, so cod is always i to 9.
+            cod = nRandom.Next(i, 10)
             tempStore = a(i)
             a(i) = a(cod)
             a(cod) = tempStore
