@@ -25,6 +25,7 @@ Public Class Enviar_Comandos
         Dim ServidorPrint As PrintServer = New PrintServer
         Dim str_Servidor As String
         str_Servidor = ServidorPrint.Name
+        ServidorPrint.Dispose()
 
         If File.Exists(Ruta_Folder) Then
             'Si el folder ya existe y contiene un fichero con el mismo nombre lo remplazara.
