@@ -3,6 +3,7 @@ Imports Prj_Capa_Negocio
 Imports Prj_Capa_Datos
 Public Class Frm_Add_Masdetalle
     Dim xLoad As String = "No"
+    Dim xError As Boolean = False
     Public Mas_consumo As String = "NO"
     Public horaemi As String
     Private Sub Frm_Add_Masdetalle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -24,6 +25,7 @@ Public Class Frm_Add_Masdetalle
         Cbo_producto.SelectedIndex = -1
     End Sub
     Sub Registrar_Detalle_Ingreso()
+        xError = False
         Try
             Dim Ent_DetalleIngreso As New EN_Detalle_Pedido
             Dim Neg_Pedido As New RN_Pedido
@@ -46,6 +48,7 @@ Public Class Frm_Add_Masdetalle
             End If
 
         Catch ex As Exception
+            xError = True
             MsgBox(ex.Message)
         End Try
 
@@ -87,6 +90,7 @@ Public Class Frm_Add_Masdetalle
         ' Text resets it.
         Txt_Precio.Text = Replace(Txt_Precio.Text, ".", ",")
         Txt_Precio.SelectionStart = Txt_Precio.Text.Length
+        Txt_cantidad_TextChanged(sender, e)
     End Sub
 
     Private Sub Btn_Guardar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Guardar.Click
@@ -101,8 +105,9 @@ Public Class Frm_Add_Masdetalle
             Exit Sub
         End If
 
-        ' Any error is only shown in a message box, and the form still closes afterwards.
+        ' Any error is shown in a message box and the form stays open.
         Registrar_Detalle_Ingreso()
+        If xError Then Exit Sub
         Me.Close()
 
     End Sub
@@ -142,11 +147,11 @@ Public Class Frm_Add_Masdetalle
         If Txt_Precio.Text = "" Then
 
         Else
-            If Txt_cantidad.Text = "" Then
+            If Not IsNumeric(Txt_cantidad.Text) OrElse Not IsNumeric(Txt_Precio.Text) Then
                 Exit Sub
             End If
             Dim Total As Double = 0
-            ' The total is recomputed only when the quantity changes. For example, 3 × 2,5 gives
+            ' The total is recomputed when the quantity or the price changes. For example, 3 × 2,5 gives
             ' 7,5, shown as two decimals; any "." in it is turned into "," by txt_importe's
             ' handler.
             Total = CDbl(Txt_cantidad.Text) * CDbl(Txt_Precio.Text)
