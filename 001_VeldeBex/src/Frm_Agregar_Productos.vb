@@ -60,6 +60,7 @@ Public Class Frm_Agregar_Productos
         If ds_Productos.Rows.Count > 0 Then
             Llenar_Grilla_Productos(ds_Productos)
         Else
+            Lsv_Productos.Items.Clear()
             MsgBox("No hay Datos", MsgBoxStyle.Exclamation, "Resultado de Busqueda")
         End If
     End Sub
@@ -211,6 +212,7 @@ Public Class Frm_Agregar_Productos
 
         If Txt_Precio.Text = "" Then Exit Sub
         If Txt_Cantidad.Text = "" Then Exit Sub
+        If Not IsNumeric(Txt_Precio.Text) OrElse Not IsNumeric(Txt_Cantidad.Text) Then Exit Sub
         Dim valor As Double = 0.0
         valor = CDbl(Txt_Precio.Text) * CDbl(Txt_Cantidad.Text)
         Txt_Importe.Text = valor.ToString("###0.00")
@@ -219,9 +221,13 @@ Public Class Frm_Agregar_Productos
 
     Private Sub Btn_Aceptar_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Aceptar.Click
 
-        ' This runs before the product checks. With quantity or stock empty, CDbl throws here
-        ' because there is no Try.
-        If CDbl(Txt_Cantidad.Text) > CDbl(Txt_Stock.Text) Then
+        ' This runs before the product checks. A quantity that is not a number stops here, and an
+        ' empty stock skips the comparison.
+        If Not IsNumeric(Txt_Cantidad.Text) Then
+            Txt_Cantidad.Focus()
+            Exit Sub
+        End If
+        If IsNumeric(Txt_Stock.Text) AndAlso CDbl(Txt_Cantidad.Text) > CDbl(Txt_Stock.Text) Then
             MsgBox("La cantidad no Puede Superar al Stock Disponible", MsgBoxStyle.Exclamation, "Informe de Productos")
             Txt_Cantidad.Text = "1"
             Txt_Cantidad.Focus()
