@@ -124,9 +124,9 @@ Public Class Frm_Cierre_Caja
         Dim totaleningreso, diferencia As Double
         totaleningreso = 0
         diferencia = 0
-        ' Math.Abs drops the sign: cash 150.00 and vouchers 200.00 give -50 here, shown as 50.00.
+        ' The sign is kept: cash 150.00 and vouchers 200.00 give -50 here, shown as -50.00.
         diferencia = CDbl(Txt_Efectivo.Text) - CDbl(Txt_Egreso.Text)
-        totaleningreso = Math.Abs(diferencia)
+        totaleningreso = diferencia
         Txt_Total_Venta.Text = totaleningreso.ToString("###0.00")
     End Sub
 
