@@ -31,6 +31,7 @@ Public Class Frm_Editar_Costo
             Exit Sub
         End If
 
+        If Not IsNumeric(Txt_Precio.Text) OrElse Not IsNumeric(Txt_Cantidad.Text) Then Exit Sub
         ' CDbl follows the current culture, so the comma is read as the decimal mark. Example:
         ' price 2,5 and quantity 4 give "10,00".
         CALCULO = CDbl(Txt_Precio.Text) * CDbl(Txt_Cantidad.Text)
@@ -51,6 +52,7 @@ Public Class Frm_Editar_Costo
         End If
         
 
+        If Not IsNumeric(Txt_Precio.Text) OrElse Not IsNumeric(Txt_Cantidad.Text) Then Exit Sub
         CALCULO = CDbl(Txt_Precio.Text) * CDbl(Txt_Cantidad.Text)
         Txt_Importe.Text = CALCULO.ToString("###0.00")
     End Sub
@@ -74,8 +76,8 @@ Public Class Frm_Editar_Costo
 
     Private Sub Btn_Guardar_Guia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Guardar_Guia.Click
 
-        ' Only the literal "0" counts as zero; "0,0" passes this check.
-        If Txt_Cantidad.Text = "0" Or Txt_Cantidad.Text = "" Then
+        ' An empty or non-numeric quantity, or one that reads as zero such as "0,0", fails here.
+        If Not IsNumeric(Txt_Cantidad.Text) OrElse CDbl(Txt_Cantidad.Text) = 0 Then
             MsgBox("Verifique la Cantidad", MsgBoxStyle.Critical, "Aviso de Seguridad")
             Txt_Cantidad.Focus()
             Exit Sub
