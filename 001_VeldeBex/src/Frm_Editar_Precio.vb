@@ -27,6 +27,7 @@ Public Class Frm_Editar_Precio
         If Txt_Precio.Text = "" Then
             Exit Sub
         End If
+        If Not IsNumeric(Txt_Precio.Text) OrElse Not IsNumeric(Txt_Cantidad.Text) Then Exit Sub
         Importe = CDbl(Txt_Precio.Text) * CDbl(Txt_Cantidad.Text)
         ' The format always shows two decimals and at least one integer digit, so 7.5 becomes
         ' "7.50", which the Importe handler then turns into "7,50".
@@ -43,6 +44,7 @@ Public Class Frm_Editar_Precio
         If Txt_Precio.Text = "" Then
             Exit Sub
         End If
+        If Not IsNumeric(Txt_Precio.Text) OrElse Not IsNumeric(Txt_Cantidad.Text) Then Exit Sub
         Importe = CDbl(Txt_Precio.Text) * CDbl(Txt_Cantidad.Text)
         Txt_Importe.Text = Importe.ToString("###0.00")
     End Sub
@@ -63,7 +65,8 @@ Public Class Frm_Editar_Precio
         e.KeyChar = ChrW(Solo_Numeros_precios(Asc(e.KeyChar)))
     End Sub
     Private Sub Btn_Guardar_Guia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Guardar_Guia.Click
-        If Txt_Cantidad.Text = "0" Or Txt_Cantidad.Text = "" Then
+        ' An empty or non-numeric quantity, or one that reads as zero such as "0,0", fails here.
+        If Not IsNumeric(Txt_Cantidad.Text) OrElse CDbl(Txt_Cantidad.Text) = 0 Then
             MsgBox("Verifique la Cantidad", MsgBoxStyle.Critical, "Aviso de Seguridad")
             Txt_Cantidad.Focus()
             Exit Sub
