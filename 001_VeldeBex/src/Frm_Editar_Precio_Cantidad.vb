@@ -48,13 +48,12 @@ Public Class Frm_Editar_Precio_Cantidad
         Dim _importeTotal As Double = 0
         Dim PrecioXminuto As Double = 0
 
-        ' Only the exact text "0" or an empty box stops here. Other non-numeric text reaches CDbl,
-        ' which throws.
-        If txt_Costo_hora.Text = "0" Or txt_Costo_hora.Text = "" Then
+        ' The exact text "0", an empty box or non-numeric text stops here, before CDbl.
+        If txt_Costo_hora.Text = "0" Or txt_Costo_hora.Text = "" Or Not IsNumeric(txt_Costo_hora.Text) Then
             Exit Sub
         End If
 
-        If txt_Total_mintos.Text = "0" Or txt_Total_mintos.Text = "" Then
+        If txt_Total_mintos.Text = "0" Or txt_Total_mintos.Text = "" Or Not IsNumeric(txt_Total_mintos.Text) Then
             Exit Sub
         End If
 
