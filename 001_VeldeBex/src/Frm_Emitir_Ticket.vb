@@ -100,6 +100,11 @@ Public Class Frm_Emitir_Ticket
                 Fila.SubItems.Add(.Txt_Precio.Text)
                 Fila.SubItems.Add(.Txt_Importe.Text)
                 Fila.SubItems.Add("Cancelado")
+                If Editar_Venta = True Then
+                    Dim Rn_Producto As New RN_Producto
+                    Rn_Producto.RN_Descontar_Stock_Prodcto(.Lbl_Id_Prod.Text, .Txt_Cantidad.Text)
+                    SeAgrego = True
+                End If
             End With
             Calcular()
             colorear_columna()
@@ -129,7 +134,7 @@ Public Class Frm_Emitir_Ticket
                 Fila.SubItems.Add(.Txt_Importe.Text)
                 Fila.SubItems.Add("Cancelado")
 
-                ' Stock is only changed here, in edit mode, at the moment the line is added. A new
+                ' Stock is only changed in edit mode, at the moment the line is added. A new
                 ' sale does not touch stock in this form.
                 Rn_Producto.RN_Descontar_Stock_Prodcto(.Lbl_Id_Prod.Text, .Txt_Cantidad.Text)
                 SeAgrego = True
@@ -224,14 +229,16 @@ Public Class Frm_Emitir_Ticket
                 Dim ID_producto As String = ""
                 Dim Cantidad As Double = 0.0
 
-                With Lsv_Ticket.SelectedItems.Item(0)
-                    ID_producto = .SubItems.Item(0).Text
-                    Cantidad = .SubItems.Item(3).Text
-                End With
+                For I = Lsv_Ticket.SelectedItems.Count - 1 To 0 Step -1
+                    With Lsv_Ticket.SelectedItems.Item(I)
+                        ID_producto = .SubItems.Item(0).Text
+                        Cantidad = .SubItems.Item(3).Text
+                    End With
 
-                ' The quantity returned to stock is read from column 3 of the selected row before
-                ' that row is removed.
-                Rn_Producto.RN_Reingresar_Stock_Prodcto(ID_producto, Cantidad)
+                    ' The quantity returned to stock is read from column 3 of each selected row
+                    ' before the rows are removed.
+                    Rn_Producto.RN_Reingresar_Stock_Prodcto(ID_producto, Cantidad)
+                Next
                 SeAgrego = True
                 With Lsv_Ticket
                     ' Selected rows are removed from the last to the first, so the remaining
@@ -306,8 +313,8 @@ Public Class Frm_Emitir_Ticket
             ' Guardar_Caja catches its own errors, so the steps after it still run if the cash
             ' entry fails.
             Guardar_Caja()
-            ' If the sound throws, the steps after it are skipped, including marking the order
-            ' attended and printing.
+            ' A missing sound file is skipped, so the steps after it still run, including marking
+            ' the order attended and printing.
             Tocar_audio_Paracobrar()
             rn_Pedido.RN_Pedido_Atendido(Lbl_Cod.Text)
 
@@ -415,6 +422,7 @@ Public Class Frm_Emitir_Ticket
         ' The sound file is looked up next to the executable. Play returns without waiting for the
         ' sound to finish.
         Dim Reproductor As New System.Media.SoundPlayer(Directorio & "\Efectocaja.wav")
+        If Not System.IO.File.Exists(Directorio & "\Efectocaja.wav") Then Exit Sub
         Reproductor.Play()
     End Sub
 
