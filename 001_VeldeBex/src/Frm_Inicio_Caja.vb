@@ -60,10 +60,11 @@ Public Class Frm_Inicio_Caja
     Private Sub Txt_inicioCaja_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_inicioCaja.TextChanged
         ' "12.50" becomes "12,50". The re-raised TextChanged finds no dot and leaves the text
         ' unchanged.
+        Dim posicion As Integer = Txt_inicioCaja.SelectionStart
         Txt_inicioCaja.Text = Txt_inicioCaja.Text.Replace(".", ",")
-        ' Assigning Text puts the caret back at the start, so it is moved to the end to keep
+        ' Assigning Text puts the caret back at the start, so it is put back where it was to keep
         ' typing in place.
-        Txt_inicioCaja.SelectionStart = Txt_inicioCaja.Text.Length
+        Txt_inicioCaja.SelectionStart = posicion
     End Sub
 
     Private Sub Panel1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove
