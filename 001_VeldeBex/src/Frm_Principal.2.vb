@@ -244,12 +244,12 @@ Partial Public Class Frm_Principal
 
     Private Sub Btn_startpc1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc1.Click
         Dim Enviar_Comando As New Enviar_Comandos
-        If cantidad1.Text = "" Then
+        If cantidad1.Text = "" Or Not IsNumeric(cantidad1.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             cantidad1.Focus()
             Exit Sub
 
-        ElseIf cantidad1.Text = 1 Then
+        ElseIf cantidad1.Text = 1 Or cantidad1.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             cantidad1.Text = ""
             cantidad1.Focus()
@@ -272,6 +272,7 @@ Partial Public Class Frm_Principal
             Enviar_Comando.Reiniciar_Tiempo("Uno")
         Else
             Calcular_Importe_Iniciar(cantidad1.Text)
+            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
             lbl_Pc01_TotalMinuto.Text = "00"
             ' The counters are reset before Timer1 starts, so the new session counts from zero.
             Lbl_Cro_pc1.Text = "00:00:00"
@@ -301,7 +302,7 @@ Partial Public Class Frm_Principal
                 Generar_IdPedido()
                 Lbl_idreg_pc1.Text = xCodigo_Reg
                 Registrar_Ingreso()
-                band1 = 1
+                If xCodigo_Reg = "" Then band1 = 1
             ElseIf band1 = 1 Then
                 Registrar_Detalle_Ingreso(Lbl_idreg_pc1.Text)
             End If
