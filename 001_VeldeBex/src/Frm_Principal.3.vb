@@ -19,7 +19,7 @@ Partial Public Class Frm_Principal
         End If
 
         ' The text is converted to a number for this comparison, so "1" and "01" both stop here.
-        If cantidad2.Text = 1 Then
+        If cantidad2.Text = 1 Or cantidad2.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             cantidad2.Text = ""
             cantidad2.Focus()
