@@ -4,19 +4,19 @@ Partial Public Class Frm_Principal
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Starts or resumes booth eleven. An empty box, 1, or anything above 60 is rejected with a
-    ''' message, and the box is cleared except when it was empty.
+    ''' Starts or resumes booth eleven. An empty box, 1, a negative amount or anything above 60 is
+    ''' rejected with a message, and the box is cleared except when it was empty.
     ''' </summary>
     Private Sub Btn_startpc11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc11.Click
         Dim Permisos As New Enviar_Comandos
 
         ' The checks below compare the box text as a number, so they rely on it holding digits.
-        ' The order is: empty, then 1, then above 60, then the resume flag.
+        ' The order is: empty, then 1 or negative, then above 60, then the resume flag.
         If Cantidad11.Text = "" Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Cantidad11.Focus()
 
-        ElseIf Cantidad11.Text = 1 Then
+        ElseIf Cantidad11.Text = 1 Or Cantidad11.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Cantidad11.Text = ""
             Cantidad11.Focus()
@@ -537,6 +537,7 @@ Partial Public Class Frm_Principal
     ''' starting a new session.
     ''' </summary>
     Private Sub Btn_Stoppc11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc11.Click
+        If Not Timer11.Enabled Then Exit Sub
         nombrePc = "Once"
         Banderita11 = "reiniciar"
         Dim Pausar As New Enviar_Comandos
