@@ -167,21 +167,22 @@ Public Class Frm_Registrar_Productos
         Try
             OpenFileDialog1.ShowDialog()
             If OpenFileDialog1.FileName <> "" Then
-                Ruta_Foto = OpenFileDialog1.FileName
+                Dim Ruta_Nueva As String = OpenFileDialog1.FileName
                 ' Mid is 1-based, so starting at Lng - 2 takes the last three characters, e.g.
                 ' "C:\a.jpg" (length 8) gives "jpg". Starting at Lng - 3 takes four, for "jpeg".
-                Dim Lng = Ruta_Foto.Length
-                Dim Elimin = Mid(RTrim(Ruta_Foto), Lng - 2, Lng)
+                Dim Lng = Ruta_Nueva.Length
+                Dim Elimin = Mid(RTrim(Ruta_Nueva), Lng - 2, Lng)
                 If Elimin <> "gif" And Elimin <> "bmp" And Elimin <> "jpg" And Elimin <> "jpeg" And Elimin <> "GIF" And Elimin <> "BMP" And Elimin <> "JPG" And Elimin <> "JPEG" And Elimin <> "PNG" And Elimin <> "png" Then
-                    Elimin = Mid(RTrim(Ruta_Foto), Lng - 3, Lng)
+                    Elimin = Mid(RTrim(Ruta_Nueva), Lng - 3, Lng)
                     If Elimin <> "jpeg" And Elimin <> "JPEG" And Elimin <> "log1" Then
                         MsgBox("formato de imagen no valido, busque otra imagen", MsgBoxStyle.OkOnly)
                         Exit Sub
-                    ElseIf Elimin <> "log1" Then
+                    ElseIf Elimin <> "log1" And Elimin <> "jpeg" And Elimin <> "JPEG" Then
                         Exit Sub
                     End If
                 End If
-                Pic_foto.Load(Ruta_Foto)
+                Pic_foto.Load(Ruta_Nueva)
+                Ruta_Foto = Ruta_Nueva
             End If
         Catch ex As Exception
             ' Any failure to load the chosen file falls back to "Sin foto.png" in the startup
