@@ -8,8 +8,8 @@ Public Class Frm_Ver_Consumo
         Configura_Listview()
         ' Reads the order whose code is already in Lbl_Cod, so the caller must set Lbl_Cod before
         ' showing the form.
-        Leer_Pedido_consumoCliente(Me.Lbl_Cod.Text) ' muestra el detalle de pedido del cliente
         Cargar_Clientes()
+        Leer_Pedido_consumoCliente(Me.Lbl_Cod.Text) ' muestra el detalle de pedido del cliente
         ahoraes = "si"
     End Sub
 
