@@ -135,8 +135,11 @@ Public Class Frm_Ver_Movimiento
                 MsgBox("No se Envio parametro, Seleccione una Item", MsgBoxStyle.Exclamation, "Advertencia de Seguridad")
                 Exit Sub
             End If
-            ' The grid is not reloaded after this call.
+            ' The deleted rows, all those of that code, are removed from the grid after this call.
             ln_Caja.RN_Eliminar_Movimiento_Caja(CodPedido)
+            For I As Integer = Me.dgv_data.Rows.Count - 1 To 0 Step -1
+                If Me.dgv_data.Item(6, I).Value = CodPedido Then Me.dgv_data.Rows.RemoveAt(I)
+            Next
 
         Else
             MsgBox("Clave Incorrecta", MsgBoxStyle.Exclamation, "Advertencia de Seguridad")
