@@ -253,6 +253,7 @@ Public Class Frm_ver_Pedidos
         'Eliminamos Pedido
         Rn_Pedido.RN_Eliminar_Pedido_Boton_Anular(xId_Ped)
         If BD_Pedido.Error_Ped = "No" Then
+            Lsv_Pedidos.SelectedItems(0).Remove()
             MsgBox("El registro se elimino de la base de datos", MsgBoxStyle.Exclamation, "Informe de Anulacion")
         End If
 
