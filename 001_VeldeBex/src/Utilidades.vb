@@ -33,7 +33,7 @@ Module Utilidades
         ' every press. Enter, Backspace, space and comma are allowed too.
         Select Case TECLAS
             Case 65 To 90, 97 To 122, 164, _
-            165, 13, 8, 32, 44
+            165, 209, 241, 13, 8, 32, 44
                 Solo_Letras = TECLAS
             Case Else
                 MsgBox("Por favor no Ingreses Numero; Sólo se admiten Letras", MsgBoxStyle.Exclamation, _
