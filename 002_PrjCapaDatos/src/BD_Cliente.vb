@@ -13,6 +13,7 @@ Public Class BD_Cliente
             ap.SelectCommand.CommandType = CommandType.StoredProcedure
             Dim dt As DataTable = New DataTable
             ap.Fill(dt)
+            cn.Close()
             ap = Nothing
             Return dt
         Catch ex As Exception
@@ -31,6 +32,7 @@ Public Class BD_Cliente
             ap.SelectCommand.Parameters.AddWithValue("@IdCliente", nombrecli)
             Dim dt As DataTable = New DataTable
             ap.Fill(dt)
+            cn.Close()
             ap = Nothing
             Return dt(0)(0).ToString
         Catch ex As Exception
