@@ -135,6 +135,7 @@ Public Class Bd_Cierre_Caja
             Dim dt As DataTable = New DataTable
             ap.Fill(dt)
             ap = Nothing
+            cn.Close()
             Return dt
         Catch ex As Exception
             MsgBox("Error : " & ex.Message, MsgBoxStyle.Critical, "Ayuda del Sistema")
@@ -253,6 +254,7 @@ Public Class Bd_Cierre_Caja
             Dim dt As DataTable = New DataTable
             ap.Fill(dt)
             ap = Nothing
+            cn.Close()
             Return dt(0)(0).ToString
         Catch ex As Exception
             MsgBox("Error : " & ex.Message, MsgBoxStyle.Critical, "Ayuda del Sistema")
@@ -270,6 +272,7 @@ Public Class Bd_Cierre_Caja
             Dim dt As DataTable = New DataTable
             ap.Fill(dt)
             ap = Nothing
+            cn.Close()
             Return dt(0)(0).ToString
         Catch ex As Exception
             MsgBox("Error : " & ex.Message, MsgBoxStyle.Critical, "Ayuda del Sistema")
