@@ -12,7 +12,7 @@ Module Mdl_Coneccion
             Return entrada
         Catch ex As Exception
             MsgBox(ex.Message)
-            Return False
+            Return Nothing
         End Try
     End Function
 End Module
