@@ -12,7 +12,7 @@ Partial Public Class Frm_Principal
     Private Sub Btn_startpc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc2.Click
         Dim controllerTiempo As New Enviar_Comandos
         '------------------ RESTRICCIONES DE CANTIDAD DE TIEMPO ---------------------
-        If cantidad2.Text = "" Then
+        If cantidad2.Text = "" Or Not IsNumeric(cantidad2.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             cantidad2.Focus()
             Exit Sub
@@ -48,6 +48,7 @@ Partial Public Class Frm_Principal
 
             '----------------- CALCULOS DE IMPORTE INICIAL --------------------
             Me.Calcular_Importe_Iniciar(cantidad2.Text)
+            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
             '----------------- MOSTRAR DATOS DE PC02 ---------------------------------------------
             lbl_Pc02_TotalMinuto.Text = "00"
             Banderita2 = ""
@@ -87,9 +88,9 @@ Partial Public Class Frm_Principal
                 Generar_IdPedido()
                 Lbl_idreg_pc2.Text = xCodigo_Reg
                 Registrar_Ingreso()
-                ' Set only after the entry is written, so every later start on this PC becomes a
-                ' detail of that entry.
-                band2 = 1
+                ' Set only when the entry was written (Registrar_Ingreso then clears xCodigo_Reg), so
+                ' every later start on this PC becomes a detail of that entry.
+                If xCodigo_Reg = "" Then band2 = 1
             ElseIf band2 = 1 Then
                 Registrar_Detalle_Ingreso(Lbl_idreg_pc2.Text)
             End If
@@ -105,13 +106,13 @@ Partial Public Class Frm_Principal
     Private Sub Btn_startpc3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc3.Click
         Dim controllerTiempo As New Enviar_Comandos
         '-------------------- RESTRICCIONES DE TIEMPO ------------------------------
-        If Cantidad3.Text = "" Then
+        If Cantidad3.Text = "" Or Not IsNumeric(Cantidad3.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Cantidad3.Focus()
             Exit Sub
         End If
 
-        If Cantidad3.Text = 1 Then
+        If Cantidad3.Text = 1 Or Cantidad3.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Cantidad3.Text = ""
             Cantidad3.Focus()
@@ -137,6 +138,7 @@ Partial Public Class Frm_Principal
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
                 Me.Calcular_Importe_Iniciar(Cantidad3.Text)
+                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC03 --------------------------------------------
                 lbl_Pc03_TotalMinuto.Text = "00"
                 Banderita3 = ""
@@ -165,7 +167,7 @@ Partial Public Class Frm_Principal
                     Generar_IdPedido()
                     Lbl_idreg_pc3.Text = xCodigo_Reg
                     Registrar_Ingreso()
-                    band3 = 1
+                    If xCodigo_Reg = "" Then band3 = 1
                 ElseIf band3 = 1 Then
                     Registrar_Detalle_Ingreso(Lbl_idreg_pc3.Text)
                 End If
@@ -180,13 +182,13 @@ Partial Public Class Frm_Principal
     Private Sub Btn_startpc4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc4.Click
         Dim controllerTiempo As New Enviar_Comandos
         '--------------------RESTRICCIONES DE TIEMPO ---------------------------------------------
-        If Cantidad4.Text = "" Then
+        If Cantidad4.Text = "" Or Not IsNumeric(Cantidad4.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Cantidad4.Focus()
             Exit Sub
         End If
 
-        If Cantidad4.Text = 1 Then
+        If Cantidad4.Text = 1 Or Cantidad4.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Cantidad4.Text = ""
             Cantidad4.Focus()
@@ -212,6 +214,7 @@ Partial Public Class Frm_Principal
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
                 Me.Calcular_Importe_Iniciar(Cantidad4.Text)
+                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC04 --------------------------------------------
                 lbl_Pc04_TotalMinuto.Text = "00"
                 Banderita4 = ""
@@ -240,7 +243,7 @@ Partial Public Class Frm_Principal
                     Generar_IdPedido()
                     Lbl_idreg_pc4.Text = xCodigo_Reg
                     Registrar_Ingreso()
-                    band4 = 1
+                    If xCodigo_Reg = "" Then band4 = 1
                 ElseIf band4 = 1 Then
                     Registrar_Detalle_Ingreso(Lbl_idreg_pc4.Text)
                 End If
@@ -254,13 +257,13 @@ Partial Public Class Frm_Principal
     Private Sub Btn_startpc5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc5.Click
         Dim controllerTiempo As New Enviar_Comandos
         '----------------------- RESTRICCIONES DE TIEMPOS --------------------------------
-        If Cantidad5.Text = "" Then
+        If Cantidad5.Text = "" Or Not IsNumeric(Cantidad5.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Cantidad5.Focus()
             Exit Sub
         End If
 
-        If Cantidad5.Text = 1 Then
+        If Cantidad5.Text = 1 Or Cantidad5.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Cantidad5.Text = ""
             Cantidad5.Focus()
@@ -285,6 +288,7 @@ Partial Public Class Frm_Principal
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
                 Me.Calcular_Importe_Iniciar(Cantidad5.Text)
+                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC05 --------------------------------------------
                 lbl_Pc05_TotalMinuto.Text = "00"
                 Banderita5 = ""
@@ -313,7 +317,7 @@ Partial Public Class Frm_Principal
                     Generar_IdPedido()
                     Lbl_idreg_pc5.Text = xCodigo_Reg
                     Registrar_Ingreso()
-                    band5 = 1
+                    If xCodigo_Reg = "" Then band5 = 1
                 ElseIf band5 = 1 Then
                     Registrar_Detalle_Ingreso(Lbl_idreg_pc5.Text)
                 End If
@@ -327,13 +331,13 @@ Partial Public Class Frm_Principal
     Private Sub Btn_startpc6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc6.Click
         Dim controllerTiempo As New Enviar_Comandos
         '---------------- RESTRICCIONES DE TIEMPO ------------------------------
-        If Cantidad6.Text = "" Then
+        If Cantidad6.Text = "" Or Not IsNumeric(Cantidad6.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Cantidad6.Focus()
             Exit Sub
         End If
 
-        If Cantidad6.Text = 1 Then
+        If Cantidad6.Text = 1 Or Cantidad6.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Cantidad6.Text = ""
             Cantidad6.Focus()
@@ -359,6 +363,7 @@ Partial Public Class Frm_Principal
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
                 Me.Calcular_Importe_Iniciar(Cantidad6.Text)
+                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC06 --------------------------------------------
                 lbl_Pc06_TotalMinuto.Text = "00"
                 Banderita6 = ""
@@ -387,7 +392,7 @@ Partial Public Class Frm_Principal
                     Generar_IdPedido()
                     Lbl_idreg_pc6.Text = xCodigo_Reg
                     Registrar_Ingreso()
-                    band6 = 1
+                    If xCodigo_Reg = "" Then band6 = 1
                 ElseIf band6 = 1 Then
                     Registrar_Detalle_Ingreso(Lbl_idreg_pc6.Text)
                 End If
@@ -401,13 +406,13 @@ Partial Public Class Frm_Principal
     Private Sub Btn_startpc7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc7.Click
         Dim controllerTiempo As New Enviar_Comandos
         '----------------- RESTRICCIONES DE TIEMPO ------------------------------
-        If Cantidad7.Text = "" Then
+        If Cantidad7.Text = "" Or Not IsNumeric(Cantidad7.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Cantidad7.Focus()
             Exit Sub
         End If
 
-        If Cantidad7.Text = 1 Then
+        If Cantidad7.Text = 1 Or Cantidad7.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Cantidad7.Text = ""
             Cantidad7.Focus()
@@ -432,6 +437,7 @@ Partial Public Class Frm_Principal
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
                 Me.Calcular_Importe_Iniciar(Cantidad7.Text)
+                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC07 --------------------------------------------
                 lbl_Pc07_TotalMinuto.Text = "00"
                 Banderita7 = ""
@@ -461,7 +467,7 @@ Partial Public Class Frm_Principal
                     Generar_IdPedido()
                     Lbl_idreg_pc7.Text = xCodigo_Reg
                     Registrar_Ingreso()
-                    band7 = 1
+                    If xCodigo_Reg = "" Then band7 = 1
                 ElseIf band7 = 1 Then
                     Registrar_Detalle_Ingreso(Lbl_idreg_pc7.Text)
                 End If
@@ -475,13 +481,13 @@ Partial Public Class Frm_Principal
     Private Sub Btn_startpc8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc8.Click
         Dim controllerTiempo As New Enviar_Comandos
         '----------------------RESTRICCIONES DE TIEMPO -----------------------------
-        If Cantidad8.Text = "" Then
+        If Cantidad8.Text = "" Or Not IsNumeric(Cantidad8.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Cantidad8.Focus()
             Exit Sub
         End If
 
-        If Cantidad8.Text = 1 Then
+        If Cantidad8.Text = 1 Or Cantidad8.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Cantidad8.Text = ""
             Cantidad8.Focus()
@@ -506,6 +512,7 @@ Partial Public Class Frm_Principal
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
                 Me.Calcular_Importe_Iniciar(Cantidad8.Text)
+                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC08 --------------------------------------------
                 lbl_Pc08_TotalMinuto.Text = "00"
                 Banderita8 = ""
@@ -534,7 +541,7 @@ Partial Public Class Frm_Principal
                     Generar_IdPedido()
                     Lbl_idreg_pc8.Text = xCodigo_Reg
                     Registrar_Ingreso()
-                    band8 = 1
+                    If xCodigo_Reg = "" Then band8 = 1
                 ElseIf band8 = 1 Then
                     Registrar_Detalle_Ingreso(Lbl_idreg_pc8.Text)
                 End If
@@ -550,13 +557,13 @@ Partial Public Class Frm_Principal
     Private Sub Btn_startpc10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc10.Click
         Dim controllerTiempo As New Enviar_Comandos
         '------------------ RESTRICCION DE TIEMPO ---------------------------------------------
-        If Cantidad10.Text = "" Then
+        If Cantidad10.Text = "" Or Not IsNumeric(Cantidad10.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Cantidad10.Focus()
             Exit Sub
         End If
 
-        If Cantidad10.Text = 1 Then
+        If Cantidad10.Text = 1 Or Cantidad10.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Cantidad10.Text = ""
             Cantidad10.Focus()
@@ -581,6 +588,7 @@ Partial Public Class Frm_Principal
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
                 Me.Calcular_Importe_Iniciar(Cantidad10.Text)
+                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC010 -------------------------------------
                 lbl_Pc10_TotalMinuto.Text = "00"
                 Banderita10 = ""
@@ -610,7 +618,7 @@ Partial Public Class Frm_Principal
                     Generar_IdPedido()
                     Lbl_idreg_pc10.Text = xCodigo_Reg
                     Registrar_Ingreso()
-                    band10 = 1
+                    If xCodigo_Reg = "" Then band10 = 1
                 ElseIf band10 = 1 Then
                     Registrar_Detalle_Ingreso(Lbl_idreg_pc10.Text)
                 End If
@@ -625,13 +633,13 @@ Partial Public Class Frm_Principal
     Private Sub Btn_startpc9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc9.Click
         Dim controllerTiempo As New Enviar_Comandos
         '-------------------RESTRICCION DE TIEMPOS ---------------------------------------
-        If Cantidad9.Text = "" Then
+        If Cantidad9.Text = "" Or Not IsNumeric(Cantidad9.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Cantidad9.Focus()
             Exit Sub
         End If
 
-        If Cantidad9.Text = 1 Then
+        If Cantidad9.Text = 1 Or Cantidad9.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Cantidad9.Text = ""
             Cantidad9.Focus()
@@ -656,6 +664,7 @@ Partial Public Class Frm_Principal
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
                 Me.Calcular_Importe_Iniciar(Cantidad9.Text)
+                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC09 -------------------------------------
                 lbl_Pc09_TotalMinuto.Text = "00"
                 Banderita9 = ""
@@ -684,7 +693,7 @@ Partial Public Class Frm_Principal
                     Generar_IdPedido()
                     Lbl_idreg_pc9.Text = xCodigo_Reg
                     Registrar_Ingreso()
-                    band9 = 1
+                    If xCodigo_Reg = "" Then band9 = 1
                 ElseIf band9 = 1 Then
                     Registrar_Detalle_Ingreso(Lbl_idreg_pc9.Text)
                 End If

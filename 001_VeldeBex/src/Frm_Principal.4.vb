@@ -12,7 +12,7 @@ Partial Public Class Frm_Principal
 
         ' The checks below compare the box text as a number, so they rely on it holding digits.
         ' The order is: empty, then 1 or negative, then above 60, then the resume flag.
-        If Cantidad11.Text = "" Then
+        If Cantidad11.Text = "" Or Not IsNumeric(Cantidad11.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Cantidad11.Focus()
 
@@ -36,6 +36,7 @@ Partial Public Class Frm_Principal
 
             ' This runs before Enviar_Tiempo, which sends the form's xCantidad rather than X.
             Calcular_Importe_Iniciar(X)
+            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
 
             ' A fresh session restarts the counters and labels at zero.
             lbl_Pc11_TotalMinuto.Text = "00"
@@ -74,7 +75,7 @@ Partial Public Class Frm_Principal
                 Generar_IdPedido()
                 Me.Lbl_idreg_pc11.Text = xCodigo_Reg
                 Registrar_Ingreso()
-                band11 = 1
+                If xCodigo_Reg = "" Then band11 = 1
             ElseIf band11 = 1 Then
                 Registrar_Detalle_Ingreso(Me.Lbl_idreg_pc11.Text)
             End If
@@ -88,11 +89,11 @@ Partial Public Class Frm_Principal
     ''' </summary>
     Private Sub Btn_startpc12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc12.Click
         Dim Permisos As New Enviar_Comandos
-        If Me.Cantidad12.Text = "" Then
+        If Me.Cantidad12.Text = "" Or Not IsNumeric(Me.Cantidad12.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Me.Cantidad12.Focus()
 
-        ElseIf Me.Cantidad12.Text = 1 Then
+        ElseIf Me.Cantidad12.Text = 1 Or Me.Cantidad12.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Me.Cantidad12.Text = ""
             Me.Cantidad12.Focus()
@@ -112,6 +113,7 @@ Partial Public Class Frm_Principal
             X = CInt(Me.Cantidad12.Text)
 
             Calcular_Importe_Iniciar(X)
+            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
 
             Me.lbl_Pc12_TotalMinuto.Text = "00"
             Banderita12 = ""
@@ -139,7 +141,7 @@ Partial Public Class Frm_Principal
                 Generar_IdPedido()
                 Me.Lbl_idreg_pc12.Text = xCodigo_Reg
                 Registrar_Ingreso()
-                band12 = 1
+                If xCodigo_Reg = "" Then band12 = 1
             ElseIf band12 = 1 Then
                 Registrar_Detalle_Ingreso(Me.Lbl_idreg_pc12.Text)
             End If
@@ -152,11 +154,11 @@ Partial Public Class Frm_Principal
     ''' </summary>
     Private Sub Btn_startpc13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc13.Click
         Dim Permisos As New Enviar_Comandos
-        If Me.Cantidad13.Text = "" Then
+        If Me.Cantidad13.Text = "" Or Not IsNumeric(Me.Cantidad13.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Me.Cantidad13.Focus()
 
-        ElseIf Me.Cantidad13.Text = 1 Then
+        ElseIf Me.Cantidad13.Text = 1 Or Me.Cantidad13.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Me.Cantidad13.Text = ""
             Me.Cantidad13.Focus()
@@ -176,6 +178,7 @@ Partial Public Class Frm_Principal
             X = CInt(Me.Cantidad13.Text)
 
             Calcular_Importe_Iniciar(X)
+            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
 
             Me.lbl_Pc13_TotalMinuto.Text = "00"
             Banderita13 = ""
@@ -202,7 +205,7 @@ Partial Public Class Frm_Principal
                 Generar_IdPedido()
                 Me.Lbl_idreg_pc13.Text = xCodigo_Reg
                 Registrar_Ingreso()
-                band13 = 1
+                If xCodigo_Reg = "" Then band13 = 1
             ElseIf band13 = 1 Then
                 Registrar_Detalle_Ingreso(Me.Lbl_idreg_pc13.Text)
             End If
@@ -215,11 +218,11 @@ Partial Public Class Frm_Principal
     ''' </summary>
     Private Sub Btn_startpc14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc14.Click
         Dim Permisos As New Enviar_Comandos
-        If Me.Cantidad14.Text = "" Then
+        If Me.Cantidad14.Text = "" Or Not IsNumeric(Me.Cantidad14.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Me.Cantidad14.Focus()
 
-        ElseIf Me.Cantidad14.Text = 1 Then
+        ElseIf Me.Cantidad14.Text = 1 Or Me.Cantidad14.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Me.Cantidad14.Text = ""
             Me.Cantidad14.Focus()
@@ -239,6 +242,7 @@ Partial Public Class Frm_Principal
             X = CInt(Me.Cantidad14.Text)
 
             Calcular_Importe_Iniciar(X)
+            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
 
             Me.lbl_Pc14_TotalMinuto.Text = "00"
             Banderita14 = ""
@@ -264,7 +268,7 @@ Partial Public Class Frm_Principal
                 Generar_IdPedido()
                 Me.Lbl_idreg_pc14.Text = xCodigo_Reg
                 Registrar_Ingreso()
-                band14 = 1
+                If xCodigo_Reg = "" Then band14 = 1
             ElseIf band14 = 1 Then
                 Registrar_Detalle_Ingreso(Me.Lbl_idreg_pc14.Text)
             End If
@@ -277,11 +281,11 @@ Partial Public Class Frm_Principal
     Private Sub Btn_startpc15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc15.Click
         Dim Permisos As New Enviar_Comandos
 
-        If Me.Cantidad15.Text = "" Then
+        If Me.Cantidad15.Text = "" Or Not IsNumeric(Me.Cantidad15.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Me.Cantidad15.Focus()
 
-        ElseIf Me.Cantidad15.Text = 1 Then
+        ElseIf Me.Cantidad15.Text = 1 Or Me.Cantidad15.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Me.Cantidad15.Text = ""
             Me.Cantidad15.Focus()
@@ -300,6 +304,7 @@ Partial Public Class Frm_Principal
             X = CInt(Me.Cantidad15.Text)
 
             Calcular_Importe_Iniciar(X)
+            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
 
             Me.lbl_Pc15_TotalMinuto.Text = "00"
             Banderita15 = ""
@@ -325,7 +330,7 @@ Partial Public Class Frm_Principal
                 Generar_IdPedido()
                 Me.Lbl_idreg_pc15.Text = xCodigo_Reg
                 Registrar_Ingreso()
-                band15 = 1
+                If xCodigo_Reg = "" Then band15 = 1
             ElseIf band15 = 1 Then
                 Registrar_Detalle_Ingreso(Me.Lbl_idreg_pc15.Text)
             End If
@@ -338,11 +343,11 @@ Partial Public Class Frm_Principal
     Private Sub Btn_startpc16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_startpc16.Click
         Dim Permisos As New Enviar_Comandos
 
-        If Me.Cantidad16.Text = "" Then
+        If Me.Cantidad16.Text = "" Or Not IsNumeric(Me.Cantidad16.Text) Then
             MsgBox("Ingrese la Cantidad de Tiempo a Asigar al Cliente", MsgBoxStyle.Critical, "Info del Sistema")
             Me.Cantidad16.Focus()
 
-        ElseIf Me.Cantidad16.Text = 1 Then
+        ElseIf Me.Cantidad16.Text = 1 Or Me.Cantidad16.Text < 0 Then
             MsgBox("El tiempo Minimo es de 2 Minutos,", MsgBoxStyle.Information, "Info Cyber Control")
             Me.Cantidad16.Text = ""
             Me.Cantidad16.Focus()
@@ -362,6 +367,7 @@ Partial Public Class Frm_Principal
             X = CInt(Me.Cantidad16.Text)
 
             Calcular_Importe_Iniciar(X)
+            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
 
             Me.lbl_Pc16_TotalMinuto.Text = "00"
             Banderita16 = ""
@@ -389,7 +395,7 @@ Partial Public Class Frm_Principal
                 Generar_IdPedido()
                 Me.Lbl_idreg_pc16.Text = xCodigo_Reg
                 Registrar_Ingreso()
-                band16 = 1
+                If xCodigo_Reg = "" Then band16 = 1
             ElseIf band16 = 1 Then
                 Registrar_Detalle_Ingreso(Me.Lbl_idreg_pc16.Text)
             End If
@@ -422,6 +428,7 @@ Partial Public Class Frm_Principal
 
     End Sub
     Private Sub Btn_Stoppc1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc1.Click
+        If Not Timer1.Enabled Then Exit Sub
         ' Nothing happens when no time was assigned or the booth is already paused, so a repeat
         ' press sends no second pause command or message.
         If cantidad1.Text = "" Then
@@ -437,6 +444,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc2.Click
+        If Not Timer2.Enabled Then Exit Sub
         If cantidad2.Text = "" Then
         ElseIf Banderita2 = "Pausado" Then
         Else
@@ -450,6 +458,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc3.Click
+        If Not Timer3.Enabled Then Exit Sub
         If Cantidad3.Text = "" Then
 
         ElseIf Banderita3 = "Pausado" Then
@@ -465,6 +474,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc4.Click
+        If Not Timer4.Enabled Then Exit Sub
         If Cantidad4.Text = "" Then
         ElseIf Banderita4 = "Pausado" Then
         Else
@@ -478,6 +488,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc5.Click
+        If Not Timer5.Enabled Then Exit Sub
         If Cantidad5.Text = "" Then
         ElseIf Banderita5 = "Pausado" Then
         Else
@@ -491,7 +502,8 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc6.Click
-        ' Unlike booths 1 to 5, this handler has no check for an empty amount or a repeat press.
+        ' Unlike booths 1 to 5, this handler has no check for an empty amount.
+        If Not Timer6.Enabled Then Exit Sub
         nombrePc = "Seis"
         Banderita6 = "reiniciar"
         Dim Pausar As New Enviar_Comandos
@@ -499,6 +511,7 @@ Partial Public Class Frm_Principal
         Timer6.Stop()
     End Sub
     Private Sub Btn_Stoppc7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc7.Click
+        If Not Timer7.Enabled Then Exit Sub
 
         nombrePc = "Siete"
 
@@ -509,6 +522,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc8.Click
+        If Not Timer8.Enabled Then Exit Sub
         nombrePc = "Ocho"
         Banderita8 = "reiniciar"
         Dim Pausar As New Enviar_Comandos
@@ -517,6 +531,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc9.Click
+        If Not Timer9.Enabled Then Exit Sub
         nombrePc = "Nueve"
         Banderita9 = "reiniciar"
         Dim Pausar As New Enviar_Comandos
@@ -525,6 +540,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc10.Click
+        If Not Timer10.Enabled Then Exit Sub
         nombrePc = "Diez"
         Banderita10 = "reiniciar"
         Dim Pausar As New Enviar_Comandos
@@ -546,6 +562,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc12.Click
+        If Not Timer12.Enabled Then Exit Sub
         nombrePc = "Doce"
         Banderita12 = "reiniciar"
         Dim Pausar As New Enviar_Comandos
@@ -554,6 +571,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc13.Click
+        If Not Timer13.Enabled Then Exit Sub
         nombrePc = "Trece"
         Banderita13 = "reiniciar"
         Dim Pausar As New Enviar_Comandos
@@ -562,6 +580,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc14.Click
+        If Not Timer14.Enabled Then Exit Sub
         nombrePc = "Catorce"
         Banderita14 = "reiniciar"
         Dim Pausar As New Enviar_Comandos
@@ -570,6 +589,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc15.Click
+        If Not Timer15.Enabled Then Exit Sub
         nombrePc = "Quince"
         Banderita15 = "reiniciar"
         Dim Pausar As New Enviar_Comandos
@@ -578,6 +598,7 @@ Partial Public Class Frm_Principal
     End Sub
 
     Private Sub Btn_Stoppc16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc16.Click
+        If Not Timer16.Enabled Then Exit Sub
         nombrePc = "Dieciseis"
         Banderita16 = "reiniciar"
         Dim Pausar As New Enviar_Comandos
