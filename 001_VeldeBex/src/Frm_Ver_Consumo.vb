@@ -309,9 +309,10 @@ Public Class Frm_Ver_Consumo
 #Region "Para tocar audio terminado el clico de introducir producto al ticket"
     Public Sub Tocar_audio_Paracobrar()
         Dim LocalPathDirectory As String = My.Application.Info.DirectoryPath
-        ' Play throws when Efectocaja.wav cannot be found; inside Registrar_Detalle_Ingreso that
-        ' ends the charge before any cash entry is written.
+        ' A missing Efectocaja.wav is skipped, so the charge in Registrar_Detalle_Ingreso still
+        ' writes its cash entries.
         Dim efecto_audio As New System.Media.SoundPlayer(LocalPathDirectory + "\Efectocaja.wav")
+        If Not System.IO.File.Exists(LocalPathDirectory + "\Efectocaja.wav") Then Exit Sub
         efecto_audio.Play()
     End Sub
 #End Region
