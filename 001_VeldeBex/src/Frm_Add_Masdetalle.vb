@@ -86,10 +86,11 @@ Public Class Frm_Add_Masdetalle
 
     Private Sub Txt_Precio_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Precio.TextChanged
         ' Assigning Text raises TextChanged again; the second pass finds no dot and leaves the
-        ' text unchanged, so it stops there. The caret is moved back to the end because assigning
+        ' text unchanged, so it stops there. The caret is put back where it was because assigning
         ' Text resets it.
+        Dim posicion As Integer = Txt_Precio.SelectionStart
         Txt_Precio.Text = Replace(Txt_Precio.Text, ".", ",")
-        Txt_Precio.SelectionStart = Txt_Precio.Text.Length
+        Txt_Precio.SelectionStart = posicion
         Txt_cantidad_TextChanged(sender, e)
     End Sub
 
@@ -141,8 +142,9 @@ Public Class Frm_Add_Masdetalle
 
     Private Sub Txt_cantidad_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_cantidad.TextChanged
 
+        Dim posicion As Integer = Txt_cantidad.SelectionStart
         Txt_cantidad.Text = Replace(Txt_cantidad.Text, ".", ",")
-        Txt_cantidad.SelectionStart = Txt_cantidad.Text.Length
+        Txt_cantidad.SelectionStart = posicion
 
         If Txt_Precio.Text = "" Then
 
@@ -179,7 +181,8 @@ Public Class Frm_Add_Masdetalle
     End Sub
 
     Private Sub txt_importe_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_importe.TextChanged
+        Dim posicion As Integer = txt_importe.SelectionStart
         txt_importe.Text = Replace(txt_importe.Text, ".", ",")
-        txt_importe.SelectionStart = txt_importe.Text.Length
+        txt_importe.SelectionStart = posicion
     End Sub
 End Class

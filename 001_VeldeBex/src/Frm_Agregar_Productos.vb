@@ -147,11 +147,12 @@ Public Class Frm_Agregar_Productos
 
     Private Sub Txt_Precio_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Precio.TextChanged
         ' CDbl parses with the current culture, so a typed dot is turned into a comma first.
-        ' Rewriting Text moves the caret to the start, hence SelectionStart is put back at the
-        ' end.
+        ' Rewriting Text moves the caret to the start, hence SelectionStart is put back where it
+        ' was.
+        Dim posicion As Integer = Txt_Precio.SelectionStart
         Txt_Precio.Text = Replace(Txt_Precio.Text, ".", ",")
 
-        Txt_Precio.SelectionStart = Txt_Precio.Text.Length
+        Txt_Precio.SelectionStart = posicion
         Try
             If Txt_Precio.Text = "" Then Exit Sub
             If Txt_Cantidad.Text = "" Then Exit Sub
@@ -166,9 +167,10 @@ Public Class Frm_Agregar_Productos
     End Sub
 
     Private Sub Txt_Cantidad_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Cantidad.TextChanged
+        Dim posicion As Integer = Txt_Cantidad.SelectionStart
         Txt_Cantidad.Text = Replace(Txt_Cantidad.Text, ".", ",")
 
-        Txt_Cantidad.SelectionStart = Txt_Cantidad.Text.Length
+        Txt_Cantidad.SelectionStart = posicion
         Try
             If Txt_Precio.Text = "" Then Exit Sub
             If Txt_Cantidad.Text = "" Then Exit Sub
@@ -191,9 +193,10 @@ Public Class Frm_Agregar_Productos
     End Sub
 
     Private Sub Txt_Importe_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Importe.TextChanged
+        Dim posicion As Integer = Txt_Importe.SelectionStart
         Txt_Importe.Text = Replace(Txt_Importe.Text, ".", ",")
 
-        Txt_Importe.SelectionStart = Txt_Importe.Text.Length
+        Txt_Importe.SelectionStart = posicion
     End Sub
 
     Private Sub Txt_Precio_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Importe.KeyPress, Txt_Precio.KeyPress, Txt_Cantidad.KeyPress

@@ -89,10 +89,11 @@ salir:
 
     Private Sub Txt_HoraPc_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_HoraPc.TextChanged
         ' Setting Text raises TextChanged again, but the second pass finds no "." and leaves the
-        ' text unchanged, so the recursion stops. The caret is moved to the end because replacing
-        ' Text resets it.
+        ' text unchanged, so the recursion stops. The caret is put back where it was because
+        ' replacing Text resets it.
+        Dim posicion As Integer = Txt_HoraPc.SelectionStart
         Txt_HoraPc.Text = Replace(Me.Txt_HoraPc.Text, ".", ",")
-        Txt_HoraPc.SelectionStart = Txt_HoraPc.Text.Length
+        Txt_HoraPc.SelectionStart = posicion
         If Txt_HoraPc.Text = "" Then Exit Sub
         Dim Minuto As Double = 0
         Minuto = Txt_HoraPc.Text / 60
@@ -176,13 +177,15 @@ salir:
     End Function
 
     Private Sub Txt_MinutoPc_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_MinutoPc.TextChanged
+        Dim posicion As Integer = Txt_MinutoPc.SelectionStart
         Txt_MinutoPc.Text = Replace(Me.Txt_MinutoPc.Text, ".", ",")
-        Txt_MinutoPc.SelectionStart = Txt_MinutoPc.Text.Length
+        Txt_MinutoPc.SelectionStart = posicion
     End Sub
 
     Private Sub Txt_StockHora_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_StockHora.TextChanged
+        Dim posicion As Integer = Txt_StockHora.SelectionStart
         Txt_StockHora.Text = Replace(Me.Txt_StockHora.Text, ".", ",")
-        Txt_StockHora.SelectionStart = Txt_StockHora.Text.Length
+        Txt_StockHora.SelectionStart = posicion
     End Sub
 
     Private Sub Txt_HoraPc_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_HoraPc.KeyPress

@@ -101,8 +101,9 @@ Public Class Frm_Cliente
 
     Private Sub Txt_Vale_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Vale.TextChanged
         ' A point becomes a comma, so the text reaching CDbl never contains a point.
+        Dim posicion As Integer = Txt_Vale.SelectionStart
         Txt_Vale.Text = Replace(Txt_Vale.Text, ".", ",")
-        Txt_Vale.SelectionStart = Txt_Vale.Text.Length
+        Txt_Vale.SelectionStart = posicion
     End Sub
 
     Private Sub Txt_Vale_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Vale.KeyPress

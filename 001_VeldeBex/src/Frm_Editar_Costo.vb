@@ -18,9 +18,10 @@ Public Class Frm_Editar_Costo
 
     Private Sub Txt_Precio_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Precio.TextChanged
         ' Assigning Text raises TextChanged again, but the second pass finds no dot and changes
-        ' nothing, so it stops; the caret is then moved back to the end.
+        ' nothing, so it stops; the caret is then put back where it was.
+        Dim posicion As Integer = Txt_Precio.SelectionStart
         Txt_Precio.Text = Replace(Txt_Precio.Text, ".", ",")
-        Txt_Precio.SelectionStart = Txt_Precio.Text.Length
+        Txt_Precio.SelectionStart = posicion
         Dim CALCULO As Double = 0
 
         If Txt_Cantidad.Text = "" Then
@@ -39,8 +40,9 @@ Public Class Frm_Editar_Costo
     End Sub
 
     Private Sub Txt_Cantidad_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Cantidad.TextChanged
+        Dim posicion As Integer = Txt_Cantidad.SelectionStart
         Txt_Cantidad.Text = Replace(Txt_Cantidad.Text, ".", ",")
-        Txt_Cantidad.SelectionStart = Txt_Cantidad.Text.Length
+        Txt_Cantidad.SelectionStart = posicion
         Dim CALCULO As Double = 0
 
         If Txt_Cantidad.Text = "" Then
@@ -58,8 +60,9 @@ Public Class Frm_Editar_Costo
     End Sub
 
     Private Sub Txt_Importe_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Importe.TextChanged
+        Dim posicion As Integer = Txt_Importe.SelectionStart
         Txt_Importe.Text = Replace(Txt_Importe.Text, ".", ",")
-        Txt_Importe.SelectionStart = Txt_Importe.Text.Length
+        Txt_Importe.SelectionStart = posicion
     End Sub
 
     Private Sub Txt_Precio_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Precio.KeyPress

@@ -14,10 +14,11 @@ Public Class Frm_Editar_Precio
     End Sub
 
     Private Sub Txt_Precio_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Precio.TextChanged
-        ' Setting Text moves the caret to the start, so the next line puts it back at the end.
+        ' Setting Text moves the caret to the start, so the line after puts it back where it was.
         ' Assigning the same text again raises no second TextChanged.
+        Dim posicion As Integer = Txt_Precio.SelectionStart
         Txt_Precio.Text = Replace(Txt_Precio.Text, ".", ",")
-        Txt_Precio.SelectionStart = Txt_Precio.Text.Length
+        Txt_Precio.SelectionStart = posicion
         Dim Importe As Double = 0
 
         ' An empty box leaves the previous total in place instead of clearing it.
@@ -34,8 +35,9 @@ Public Class Frm_Editar_Precio
         Txt_Importe.Text = Importe.ToString("###0.00")
     End Sub
     Private Sub Txt_Canti_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Cantidad.TextChanged
+        Dim posicion As Integer = Txt_Cantidad.SelectionStart
         Txt_Cantidad.Text = Replace(Txt_Cantidad.Text, ".", ",")
-        Txt_Cantidad.SelectionStart = Txt_Cantidad.Text.Length
+        Txt_Cantidad.SelectionStart = posicion
         Dim Importe As Double = 0
 
         If Txt_Cantidad.Text = "" Then
@@ -50,8 +52,9 @@ Public Class Frm_Editar_Precio
     End Sub
 
     Private Sub Txt_Importe_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txt_Importe.TextChanged
+        Dim posicion As Integer = Txt_Importe.SelectionStart
         Txt_Importe.Text = Replace(Txt_Importe.Text, ".", ",")
-        Txt_Importe.SelectionStart = Txt_Importe.Text.Length
+        Txt_Importe.SelectionStart = posicion
     End Sub
 
     Private Sub Txt_Precio_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Txt_Precio.KeyPress

@@ -241,10 +241,11 @@ Public Class Frm_Reg_Cliente
     ''' contains a point.
     ''' </summary>
     Private Sub Txt_Vale_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Vale.TextChanged
+        Dim posicion As Integer = Txt_Vale.SelectionStart
         Txt_Vale.Text = Replace(Txt_Vale.Text, ".", ",")
-        ' Reassigning Text moves the caret to the start, so it is put back at the end to let
+        ' Reassigning Text moves the caret to the start, so it is put back where it was to let
         ' typing continue.
-        Txt_Vale.SelectionStart = Txt_Vale.Text.Length
+        Txt_Vale.SelectionStart = posicion
 
     End Sub
 

@@ -76,20 +76,23 @@ Public Class Frm_Registrar_Productos
     Private Sub Txt_Precio_compra_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Precio_compra.TextChanged
         ' The decimal point becomes a comma, e.g. "12.5" becomes "12,5". Setting Text raises
         ' TextChanged again, but the second pass finds no point and leaves the text unchanged.
+        Dim posicion As Integer = Txt_Precio_compra.SelectionStart
         Txt_Precio_compra.Text = Replace(Txt_Precio_compra.Text, ".", ",")
-        ' Replacing Text moves the caret to the start, so it is put back at the end to keep typing
+        ' Replacing Text moves the caret to the start, so it is put back where it was to keep typing
         ' in order.
-        Txt_Precio_compra.SelectionStart = Txt_Precio_compra.Text.Length
+        Txt_Precio_compra.SelectionStart = posicion
     End Sub
 
     Private Sub Txt_Precio_Venta_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Precio_Venta.TextChanged
+        Dim posicion As Integer = Txt_Precio_Venta.SelectionStart
         Txt_Precio_Venta.Text = Replace(Txt_Precio_Venta.Text, ".", ",")
-        Txt_Precio_Venta.SelectionStart = Txt_Precio_Venta.Text.Length
+        Txt_Precio_Venta.SelectionStart = posicion
     End Sub
 
     Private Sub Txt_Stock_Actual_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Txt_Stock_Actual.TextChanged
+        Dim posicion As Integer = Txt_Stock_Actual.SelectionStart
         Txt_Stock_Actual.Text = Replace(Txt_Stock_Actual.Text, ".", ",")
-        Txt_Stock_Actual.SelectionStart = Txt_Stock_Actual.Text.Length
+        Txt_Stock_Actual.SelectionStart = posicion
     End Sub
     Sub Generar_IdProducto()
         Dim Cls_Generar_Id = New Crear_Id
