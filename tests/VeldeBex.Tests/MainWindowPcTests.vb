@@ -88,6 +88,9 @@ Public Class MainWindowPcTests
         TestDatabase.Reset()
         Dim p = Principal()
         Try
+            ' Stop on the PC before it runs does nothing: the start after it is a new session.
+            Ui.Find(Of ComboBox)(p, "Cantidad4").Text = "10"
+            Pulsar(p, "Btn_Stoppc4")
             Iniciar(p, "4", "Cantidad4", "10")
             Pulsar(p, "Btn_Stoppc4")
             Assert.Equal("Stop", File.ReadAllText("C:/Users/Public/VeldeBex/PcCuatro.txt").TrimEnd())
@@ -114,6 +117,9 @@ Public Class MainWindowPcTests
                                   If TypeOf f Is VeldeBex.Frm_Add_Masdetalle Then
                                       pedidoVisto = Ui.Find(Of TextBox)(f, "Txt_CodEdit").Text
                                       pcVisto = Ui.Find(Of Label)(f, "lbl_nompc").Text
+                                      ' The quantity typed before the product: the product's price
+                                      ' still makes the amount.
+                                      Ui.Find(Of TextBox)(f, "Txt_cantidad").Text = "2"
                                       Ui.Find(Of ComboBox)(f, "Cbo_producto").SelectedValue = "002"
                                       Ui.Find(Of TextBox)(f, "Txt_cantidad").Text = "2"
                                       Ui.Find(Of ComboBox)(f, "Cbo_Estado").Text = "Pendiente"
@@ -141,6 +147,14 @@ Public Class MainWindowPcTests
         Try
             Iniciar(p, "1", "cantidad1", "15")
             Dim id As String = Ui.Find(Of Label)(p, "Lbl_idreg_pc1").Text
+            ' The order is a customer's who is not the first of the list; the charge keeps them.
+            Dim cabecera As DataRow = Pedido(p, "1").First()
+            Ui.Run(Sub()
+                       Call New Prj_Capa_Negocio.RN_Cliente().RN_Ingresar_Clientes(New Prj_Capa_Entidad.EN_Cliente With {
+                           .Id_Cliente = "2", .Nombre_Cliente = "ANA TORRES", .Dni = "", .Direccion = "", .Telefono = "", .Email = "", .Fecha_Naci = Date.Today})
+                       Call New Prj_Capa_Negocio.RN_Pedido().RN_Modificar_Pedido(New Prj_Capa_Entidad.EN_Pedido With {
+                           .Id_Ped = id, .Id_Cliente = "2", .Total_Ped = cabecera("TOTAL_PED"), .Estado_Ped = cabecera("ESTADO_PED")})
+                   End Sub)
             ' The operator ticks "Cancelado" during the session; freeing the PC must untick it.
             Ui.Find(Of CheckBox)(p, "chk_canldopc1").Checked = True
             Dim visto As String = Nothing
@@ -170,6 +184,9 @@ Public Class MainWindowPcTests
             Dim caja As DataRow = movimientos.Rows.Cast(Of DataRow).Single()
             ' 15 minutes at 0,017 a minute (product 001 at 1 an hour).
             Assert.Equal({"Ingreso", "Efectivo", id, "0,26"}, {CStr(caja("TIPO_CAJA")), CStr(caja("TIPO_PAGO")), CStr(caja("NRO_PEDIDO")), CStr(caja("TOTAL_CJA"))})
+            Dim cobrado As DataTable = Nothing
+            Ui.Run(Sub() cobrado = New Prj_Capa_Negocio.RN_Pedido().BD_Leer_Pedido_por_ID(id))
+            Assert.Equal({"ANA TORRES", "ANA TORRES"}, {CStr(caja("DE_PARA")), CStr(cobrado.Rows(0)("Nombre_Completo"))})
             Assert.Equal(0, p.band1)
             Assert.Equal("", Ui.Find(Of ComboBox)(p, "cantidad1").Text)
             Assert.False(Ui.Find(Of CheckBox)(p, "chk_canldopc1").Checked)

@@ -120,4 +120,23 @@ Public Class MainWindowTests
             p.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Register_Closing_Takes_The_Vouchers_Off_The_Cash_Of_The_Day()
+        TestDatabase.Reset()
+        Dim hoy As String = Date.Today.ToString("dd/MM/yyyy")
+        Ui.Run(Sub()
+                   For Each m In {({"CJ-1", "Ingreso", "Efectivo", 150}), ({"CJ-2", "Egreso", "Vale", 200})}
+                       Call New Prj_Capa_Negocio.RN_Caja().RN_Agregar_Caja(New Prj_Capa_Entidad.EN_Caja With {.Cod_Caja = m(0), .Fecha_caja = hoy,
+                           .Tipo_CAja = m(1), .Tipo_Pago = m(2), .Concepto = "Venta al publico", .De_Para = "ANA", .Nro_Pedido = m(0), .Total_Caja = m(3), .Id_Usu = "1"})
+                   Next
+               End Sub)
+        ' Behind the licence gate the menu shows the promotion instead, so the form is opened directly.
+        Using f As New VeldeBex.Frm_Cierre_Caja
+            Ui.Run(Sub() f.Show())
+            Ui.Run(Sub() Ui.Find(Of Button)(f, "Btn_Buscar").PerformClick())
+            ' More in vouchers than in cash: the day's sale is negative.
+            Assert.Equal({"150,00", "200,00", "-50,00"}, {"Txt_Efectivo", "Txt_Egreso", "Txt_Total_Venta"}.Select(Function(c) Ui.Find(Of TextBox)(f, c).Text))
+        End Using
+    End Sub
 End Class
