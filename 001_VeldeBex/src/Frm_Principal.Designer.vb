@@ -295,6 +295,7 @@ Partial Class Frm_Principal
     Friend WithEvents lbl_statusPc As System.Windows.Forms.Label
     Friend WithEvents Lbl_Precio_xMinto As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage

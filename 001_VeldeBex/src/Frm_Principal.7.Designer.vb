@@ -1,4 +1,0 @@
-Partial Class Frm_Principal
-    Inherits System.Windows.Forms.Form
-
-End Class
