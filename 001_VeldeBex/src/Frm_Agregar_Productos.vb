@@ -236,7 +236,7 @@ Public Class Frm_Agregar_Productos
             Txt_Cantidad.Focus()
             Exit Sub
         End If
-        ' Lbl_Id_Prod starts as "0", so before any pick it is the empty product name at 584 that
+        ' Lbl_Id_Prod starts as "0", so before any pick it is the empty product name below that
         ' stops the close.
         If Lbl_Id_Prod.Text = "" Then
             MsgBox("Elige un Producto de la Lista", MsgBoxStyle.Exclamation, "Informe de Busqueda")

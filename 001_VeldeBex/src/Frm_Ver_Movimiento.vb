@@ -122,10 +122,10 @@ Public Class Frm_Ver_Movimiento
             Exit Sub
         End If
         ' InputBox returns an empty string on Cancel, so Trim below never sees Nothing.
-        Dim neterfe As String = InputBox("Por Favor Ingresa la Clave para Poder Eliminar", "Eliminar Pedido", "0", -1, -1)
+        Dim Clave As String = InputBox("Por Favor Ingresa la Clave para Poder Eliminar", "Eliminar Pedido", "0", -1, -1)
         Dim CodPedido As String = ""
         Dim ln_Caja As New Prj_Capa_Negocio.RN_Caja
-        If neterfe.Trim = "MCB" = True Then
+        If Clave.Trim = "MCB" = True Then
             With Me.dgv_data
                 ' Column 6 must hold the movement code, so this depends on the column order of the
                 ' bound table.
