@@ -1,13 +1,13 @@
 #!/bin/bash
-# Starts VeldeBex, building it first when it has not been built (dotnet build 001_VeldeBex/src/VeldeBex.vbproj).
+# Starts VeldeBex, building it first when it has not been built (dotnet build VeldeBex/src/VeldeBex.vbproj).
 # When missing, it first makes the database Documents\VeldeBex.accdb ($HOME under Mono) from the schema
 # the build puts beside the program (VeldeBex.sql); each start writes the file VeldeBex_BD.accdb beside the program,
 # which holds the connection string of that database (Mdl_Coneccion.Conectar reads it).
 set -e
 cd "$(dirname "$0")"
-bin=001_VeldeBex/src/bin/Debug/net48
+bin=VeldeBex/src/bin/Debug/net48
 db="$HOME/VeldeBex.accdb"
-[ -f "$bin/VeldeBex.exe" ] || dotnet build 001_VeldeBex/src/VeldeBex.vbproj -nologo -v q
+[ -f "$bin/VeldeBex.exe" ] || dotnet build VeldeBex/src/VeldeBex.vbproj -nologo -v q
 if [ ! -f "$db" ]; then
     rm -f "$db.new"
     sqlite3 -bail "$db.new" < "$bin/VeldeBex.sql"

@@ -5,7 +5,7 @@
 ' to SQLite through Mono.Data.Sqlite: the connection string's Data Source names the database file
 ' ("\" read as "/", Provider ignored; the file must exist). A StoredProcedure command runs the saved
 ' query of that name, which the database keeps as SQL text in its table Consultas_Guardadas (see
-' 002_PrjCapaDatos/src/VeldeBex.sql); values are bound by position, the n-th value added filling the
+' Prj_Capa_Datos/src/VeldeBex.sql); values are bound by position, the n-th value added filling the
 ' query's parameter ?n whatever its name. Errors of the engine surface as OleDbException.
 Namespace Global.System.Data.OleDb
 
