@@ -211,7 +211,10 @@ Partial Public Class Frm_Principal
     End Function
 #End Region
 
-    Private Sub Calcular_Importe_Iniciar(ByVal xValor As Integer)
+    ''' <summary>
+    ''' False, after the warning, when the hourly price is not loaded; the caller then starts nothing.
+    ''' </summary>
+    Private Function Calcular_Importe_Iniciar(ByVal xValor As Integer) As Boolean
 
         xCantidad = xValor
 
@@ -220,6 +223,7 @@ Partial Public Class Frm_Principal
         ' branch runs.
         If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then
             MsgBox("El Precio por Hora del internet no se ha cargado correctamente", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "Aviso de Seguridad")
+            Return False
         Else
             Dim resul As Double = 0.0
             Dim resultotal As Double = 0.0
@@ -235,8 +239,9 @@ Partial Public Class Frm_Principal
                 importepc = resultotal.ToString("###0.00")
             End If
         End If
+        Return True
 
-    End Sub
+    End Function
 
 #End Region
 
@@ -271,8 +276,7 @@ Partial Public Class Frm_Principal
             Mostrar_Mensaje_Bueno("Se Ha Reiniciado el Tiempo")
             Enviar_Comando.Reiniciar_Tiempo("Uno")
         Else
-            Calcular_Importe_Iniciar(cantidad1.Text)
-            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+            If Not Calcular_Importe_Iniciar(cantidad1.Text) Then Exit Sub
             lbl_Pc01_TotalMinuto.Text = "00"
             ' The counters are reset before Timer1 starts, so the new session counts from zero.
             Lbl_Cro_pc1.Text = "00:00:00"

@@ -35,8 +35,7 @@ Partial Public Class Frm_Principal
             X = CInt(Cantidad11.Text)
 
             ' This runs before Enviar_Tiempo, which sends the form's xCantidad rather than X.
-            Calcular_Importe_Iniciar(X)
-            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+            If Not Calcular_Importe_Iniciar(X) Then Exit Sub
 
             ' A fresh session restarts the counters and labels at zero.
             lbl_Pc11_TotalMinuto.Text = "00"
@@ -112,8 +111,7 @@ Partial Public Class Frm_Principal
             Dim X As Integer
             X = CInt(Me.Cantidad12.Text)
 
-            Calcular_Importe_Iniciar(X)
-            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+            If Not Calcular_Importe_Iniciar(X) Then Exit Sub
 
             Me.lbl_Pc12_TotalMinuto.Text = "00"
             Banderita12 = ""
@@ -177,8 +175,7 @@ Partial Public Class Frm_Principal
             Dim X As Integer
             X = CInt(Me.Cantidad13.Text)
 
-            Calcular_Importe_Iniciar(X)
-            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+            If Not Calcular_Importe_Iniciar(X) Then Exit Sub
 
             Me.lbl_Pc13_TotalMinuto.Text = "00"
             Banderita13 = ""
@@ -241,8 +238,7 @@ Partial Public Class Frm_Principal
             Dim X As Integer
             X = CInt(Me.Cantidad14.Text)
 
-            Calcular_Importe_Iniciar(X)
-            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+            If Not Calcular_Importe_Iniciar(X) Then Exit Sub
 
             Me.lbl_Pc14_TotalMinuto.Text = "00"
             Banderita14 = ""
@@ -303,8 +299,7 @@ Partial Public Class Frm_Principal
             Dim X As Integer
             X = CInt(Me.Cantidad15.Text)
 
-            Calcular_Importe_Iniciar(X)
-            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+            If Not Calcular_Importe_Iniciar(X) Then Exit Sub
 
             Me.lbl_Pc15_TotalMinuto.Text = "00"
             Banderita15 = ""
@@ -366,8 +361,7 @@ Partial Public Class Frm_Principal
             Dim X As Integer
             X = CInt(Me.Cantidad16.Text)
 
-            Calcular_Importe_Iniciar(X)
-            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+            If Not Calcular_Importe_Iniciar(X) Then Exit Sub
 
             Me.lbl_Pc16_TotalMinuto.Text = "00"
             Banderita16 = ""

@@ -47,8 +47,7 @@ Partial Public Class Frm_Principal
 
 
             '----------------- CALCULOS DE IMPORTE INICIAL --------------------
-            Me.Calcular_Importe_Iniciar(cantidad2.Text)
-            If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+            If Not Me.Calcular_Importe_Iniciar(cantidad2.Text) Then Exit Sub
             '----------------- MOSTRAR DATOS DE PC02 ---------------------------------------------
             lbl_Pc02_TotalMinuto.Text = "00"
             Banderita2 = ""
@@ -137,8 +136,7 @@ Partial Public Class Frm_Principal
                 Me.Mostrar_Mensaje_Bueno("Se Ha Reiniciado el Tiempo")
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
-                Me.Calcular_Importe_Iniciar(Cantidad3.Text)
-                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+                If Not Me.Calcular_Importe_Iniciar(Cantidad3.Text) Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC03 --------------------------------------------
                 lbl_Pc03_TotalMinuto.Text = "00"
                 Banderita3 = ""
@@ -213,8 +211,7 @@ Partial Public Class Frm_Principal
                 Banderita4 = ""
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
-                Me.Calcular_Importe_Iniciar(Cantidad4.Text)
-                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+                If Not Me.Calcular_Importe_Iniciar(Cantidad4.Text) Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC04 --------------------------------------------
                 lbl_Pc04_TotalMinuto.Text = "00"
                 Banderita4 = ""
@@ -287,8 +284,7 @@ Partial Public Class Frm_Principal
                 Banderita5 = ""
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
-                Me.Calcular_Importe_Iniciar(Cantidad5.Text)
-                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+                If Not Me.Calcular_Importe_Iniciar(Cantidad5.Text) Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC05 --------------------------------------------
                 lbl_Pc05_TotalMinuto.Text = "00"
                 Banderita5 = ""
@@ -362,8 +358,7 @@ Partial Public Class Frm_Principal
                 Banderita6 = ""
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
-                Me.Calcular_Importe_Iniciar(Cantidad6.Text)
-                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+                If Not Me.Calcular_Importe_Iniciar(Cantidad6.Text) Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC06 --------------------------------------------
                 lbl_Pc06_TotalMinuto.Text = "00"
                 Banderita6 = ""
@@ -436,8 +431,7 @@ Partial Public Class Frm_Principal
                 Banderita7 = ""
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
-                Me.Calcular_Importe_Iniciar(Cantidad7.Text)
-                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+                If Not Me.Calcular_Importe_Iniciar(Cantidad7.Text) Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC07 --------------------------------------------
                 lbl_Pc07_TotalMinuto.Text = "00"
                 Banderita7 = ""
@@ -511,8 +505,7 @@ Partial Public Class Frm_Principal
                 Banderita8 = ""
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
-                Me.Calcular_Importe_Iniciar(Cantidad8.Text)
-                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+                If Not Me.Calcular_Importe_Iniciar(Cantidad8.Text) Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC08 --------------------------------------------
                 lbl_Pc08_TotalMinuto.Text = "00"
                 Banderita8 = ""
@@ -587,8 +580,7 @@ Partial Public Class Frm_Principal
                 Banderita10 = ""
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
-                Me.Calcular_Importe_Iniciar(Cantidad10.Text)
-                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+                If Not Me.Calcular_Importe_Iniciar(Cantidad10.Text) Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC010 -------------------------------------
                 lbl_Pc10_TotalMinuto.Text = "00"
                 Banderita10 = ""
@@ -663,8 +655,7 @@ Partial Public Class Frm_Principal
                 Banderita9 = ""
             Else
                 '----------------- CALCULOS DE IMPORTE INICIAL --------------------
-                Me.Calcular_Importe_Iniciar(Cantidad9.Text)
-                If Lbl_Precioxhora.Text = "0" Or Lbl_Precioxhora.Text = "" Then Exit Sub
+                If Not Me.Calcular_Importe_Iniciar(Cantidad9.Text) Then Exit Sub
                 '------------------------ MOSTRAR DATOS DE PC09 -------------------------------------
                 lbl_Pc09_TotalMinuto.Text = "00"
                 Banderita9 = ""
