@@ -422,11 +422,10 @@ Partial Public Class Frm_Principal
 
     End Sub
     Private Sub Btn_Stoppc1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc1.Click
+        ' Nothing happens when the booth is not running (already paused or expired) or no time
+        ' was assigned, so a repeat press sends no second pause command or message.
         If Not Timer1.Enabled Then Exit Sub
-        ' Nothing happens when no time was assigned or the booth is already paused, so a repeat
-        ' press sends no second pause command or message.
         If cantidad1.Text = "" Then
-        ElseIf Banderita1 = "Pausado" Then
         Else
             nombrePc = "Uno"
             Banderita1 = "Pausado"
@@ -440,7 +439,6 @@ Partial Public Class Frm_Principal
     Private Sub Btn_Stoppc2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc2.Click
         If Not Timer2.Enabled Then Exit Sub
         If cantidad2.Text = "" Then
-        ElseIf Banderita2 = "Pausado" Then
         Else
             nombrePc = "Dos"
             Banderita2 = "Pausado"
@@ -455,8 +453,6 @@ Partial Public Class Frm_Principal
         If Not Timer3.Enabled Then Exit Sub
         If Cantidad3.Text = "" Then
 
-        ElseIf Banderita3 = "Pausado" Then
-
         Else
             nombrePc = "Tres"
             Banderita3 = "Pausado"
@@ -470,7 +466,6 @@ Partial Public Class Frm_Principal
     Private Sub Btn_Stoppc4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc4.Click
         If Not Timer4.Enabled Then Exit Sub
         If Cantidad4.Text = "" Then
-        ElseIf Banderita4 = "Pausado" Then
         Else
             nombrePc = "Cuatro"
             Banderita4 = "Pausado"
@@ -484,7 +479,6 @@ Partial Public Class Frm_Principal
     Private Sub Btn_Stoppc5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Stoppc5.Click
         If Not Timer5.Enabled Then Exit Sub
         If Cantidad5.Text = "" Then
-        ElseIf Banderita5 = "Pausado" Then
         Else
             nombrePc = "Cinco"
             Banderita5 = "Pausado"
