@@ -3,7 +3,6 @@ Imports Prj_Capa_Negocio
 Imports Prj_Capa_Datos
 Public Class Frm_Add_Masdetalle
     Dim xLoad As String = "No"
-    Dim xError As Boolean = False
     Public Mas_consumo As String = "NO"
     Public horaemi As String
     Private Sub Frm_Add_Masdetalle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -24,8 +23,11 @@ Public Class Frm_Add_Masdetalle
         Cbo_Estado.Text = ""
         Cbo_producto.SelectedIndex = -1
     End Sub
-    Sub Registrar_Detalle_Ingreso()
-        xError = False
+    ''' <summary>
+    ''' False, after its message, when the line could not be made (a price or amount that is not
+    ''' a number).
+    ''' </summary>
+    Function Registrar_Detalle_Ingreso() As Boolean
         Try
             Dim Ent_DetalleIngreso As New EN_Detalle_Pedido
             Dim Neg_Pedido As New RN_Pedido
@@ -46,13 +48,14 @@ Public Class Frm_Add_Masdetalle
                 Frm_Ver_Consumo.Leer_Pedido_consumoCliente(Txt_CodEdit.Text)
                 Me.Close()
             End If
+            Return True
 
         Catch ex As Exception
-            xError = True
             MsgBox(ex.Message)
+            Return False
         End Try
 
-    End Sub
+    End Function
     Sub cargar_todos_Productos()
 
         Dim Neg_Producto As New RN_Producto
@@ -107,8 +110,7 @@ Public Class Frm_Add_Masdetalle
         End If
 
         ' Any error is shown in a message box and the form stays open.
-        Registrar_Detalle_Ingreso()
-        If xError Then Exit Sub
+        If Not Registrar_Detalle_Ingreso() Then Exit Sub
         Me.Close()
 
     End Sub
