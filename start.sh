@@ -1,8 +1,7 @@
 #!/bin/bash
 # Starts VeldeBex, building it first when it has not been built (dotnet build VeldeBex/src/VeldeBex.vbproj).
 # When missing, it first makes the database Documents\VeldeBex.accdb ($HOME under Mono) from the schema
-# the build puts beside the program (VeldeBex.sql); each start writes the file VeldeBex_BD.accdb beside the program,
-# which holds the connection string of that database (Mdl_Coneccion.Conectar reads it).
+# the build puts beside the program (VeldeBex.sql).
 set -e
 cd "$(dirname "$0")"
 bin=VeldeBex/src/bin/Debug/net48
@@ -13,5 +12,4 @@ if [ ! -f "$db" ]; then
     sqlite3 -bail "$db.new" < "$bin/VeldeBex.sql"
     mv "$db.new" "$db"
 fi
-printf 'Provider=Microsoft.Ace.OLEDB.12.0;Data Source=%s' "$db" > "$bin/VeldeBex_BD.accdb"
 LANG=es_ES.UTF-8 MONO_IOMAP=all exec mono "$bin/VeldeBex.exe"

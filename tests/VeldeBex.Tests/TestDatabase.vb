@@ -1,8 +1,7 @@
 ''' <summary>
 ''' The database the data layer opens, made fresh for a test: Documents\VeldeBex.accdb ($HOME under
 ''' Mono, a temporary folder when tests/run.sh runs the tests) from the schema that ships with the data
-''' layer (VeldeBex.sql, copied beside the tests), and the connection file VeldeBex_BD.accdb beside the
-''' test host (with the program's "Sin foto.png"), which Mdl_Coneccion.Conectar reads for the methods that take their connection from it.
+''' layer (VeldeBex.sql, copied beside the tests, with the program's "Sin foto.png").
 ''' </summary>
 Public Module TestDatabase
     Public ReadOnly DatabaseFile As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "/VeldeBex.accdb"
@@ -19,6 +18,5 @@ Public Module TestDatabase
         End Using
         ' The picture of a product without a photo, which the program also has beside it.
         File.Copy(Path.Combine(Path.GetDirectoryName(schema), "Sin foto.png"), Application.StartupPath & "/Sin foto.png", True)
-        File.WriteAllText(Application.StartupPath & "/VeldeBex_BD.accdb", "Provider=Microsoft.Ace.OLEDB.12.0;Data Source=" & DatabaseFile)
     End Sub
 End Module
