@@ -112,10 +112,10 @@ Public Class Frm_Ver_Consumo
     ''' <summary>
     ''' Order of steps: mark the order Cobrado, delete its stored detail, write back every listed
     ''' row as Cancelado and take it off stock, then write the cash entries, print, and clear. An
-    ''' error stops at the failing step, shows its message, and this method does not undo the steps
-    ''' already done.
+    ''' error stops at the failing step, shows its message and returns False; this method does not
+    ''' undo the steps already done.
     ''' </summary>
-    Public Sub Registrar_Detalle_Ingreso()
+    Public Function Registrar_Detalle_Ingreso() As Boolean
         Try
             '1ro: Actualizo el estado del Pedido
             Dim Obj_RN_Ped As New Prj_Capa_Negocio.RN_Pedido
@@ -191,10 +191,12 @@ Public Class Frm_Ver_Consumo
             Frm_visor_ticket.ShowDialog()
 
             Limpiar()
+            Return True
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return False
         End Try
-    End Sub
+    End Function
 #End Region
 
     Private Sub Limpiar()
@@ -337,15 +339,13 @@ Public Class Frm_Ver_Consumo
             Me.Lbl_Nuevo_Total.Text = Frm_tipo_Pago.Lbl_Nuevo_total.Text
             Me.Lbl_Nuevo_vale.Text = Frm_tipo_Pago.Lbl_nuevo_Vale.Text
 
-            Registrar_Detalle_Ingreso() ' es el metrodo de registro nuevo 
+            If Not Registrar_Detalle_Ingreso() Then Exit Sub ' es el metrodo de registro nuevo 
 
             ' lbl_nroPc is not cleared by Limpiar, so the station name is still here after
             ' registering.
             Dim Operador As String = lbl_nroPc.Text
 
             ' Only the sixteen spelled station names free a station; any other text frees none.
-            ' This runs even when Registrar_Detalle_Ingreso reported an error, because that method
-            ' catches its own exceptions.
             If Operador = "Uno" Then
                 Frm_Principal.Limpiar_pc01()
             ElseIf Operador = "Dos" Then
