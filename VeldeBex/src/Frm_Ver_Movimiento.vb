@@ -137,8 +137,9 @@ Public Class Frm_Ver_Movimiento
             End If
             ' The deleted rows, all those of that code, are removed from the grid after this call.
             ln_Caja.RN_Eliminar_Movimiento_Caja(CodPedido)
-            For I As Integer = Me.dgv_data.Rows.Count - 1 To 0 Step -1
-                If Me.dgv_data.Item(6, I).Value = CodPedido Then Me.dgv_data.Rows.RemoveAt(I)
+            Dim Tabla As DataTable = Me.dgv_data.DataSource
+            For I As Integer = Tabla.Rows.Count - 1 To 0 Step -1
+                If Tabla.Rows(I)(6) = CodPedido Then Tabla.Rows.RemoveAt(I)
             Next
 
         Else
