@@ -125,7 +125,7 @@ Public Class Frm_Ver_Movimiento
         Dim Clave As String = InputBox("Por Favor Ingresa la Clave para Poder Eliminar", "Eliminar Pedido", "0", -1, -1)
         Dim CodPedido As String = ""
         Dim ln_Caja As New Prj_Capa_Negocio.RN_Caja
-        If Clave.Trim = "MCB" = True Then
+        If Clave.Trim = My.Settings.Clave_Eliminar = True Then
             With Me.dgv_data
                 ' Column 6 must hold the movement code, so this depends on the column order of the
                 ' bound table.

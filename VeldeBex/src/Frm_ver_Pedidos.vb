@@ -229,7 +229,7 @@ Public Class Frm_ver_Pedidos
             Dim Clave As String
             Clave = Microsoft.VisualBasic.InputBox("Por Favor Ingresa la Clave para Poder Eliminar", "Eliminar Pedido", "0")
             Dim Id_Ped As String = ""
-            If Clave.Trim = "MCB" Then
+            If Clave.Trim = My.Settings.Clave_Eliminar Then
                 With Lsv_Pedidos
                     Dim Registro As ListViewItem
                     Registro = .SelectedItems(0)

@@ -89,4 +89,50 @@ Public Class OtherFormsTests
             Assert.NotNull(Ui.Find(Of PictureBox)(f, "Pic_foto").Image)
         End Using
     End Sub
+
+    ''' <summary>Clicks Delete on a list form and answers the key prompt with clave.</summary>
+    Private Shared Function Borrar(ByVal f As Form, ByVal clave As String) As List(Of String)
+        Return Ui.Run(Sub() Ui.Find(Of Button)(f, "Btn_Delete").PerformClick(),
+                      Function(g)
+                          g.Controls.OfType(Of TextBox)().First().Text = clave
+                          g.AcceptButton.PerformClick()
+                          Return True
+                      End Function)
+    End Function
+
+    <Fact>
+    Public Sub Order_And_Cash_Movement_Are_Deleted_With_The_Key_Set_For_The_Program_Only()
+        TestDatabase.Reset()
+        Dim hoy As String = Date.Today.ToString("dd/MM/yyyy")
+        Ui.Run(Sub()
+                   Call New RN_Pedido().RN_Agregar_Pedido(New EN_Pedido With {.Id_Ped = "PE-123456", .Id_Cliente = "1",
+                       .Hora_Ingreso = "10:15:00", .Fecha_Ped = hoy, .Total_Ped = 1.5, .Id_Usu = "1"})
+                   Call New RN_Caja().RN_Agregar_Caja(New EN_Caja With {.Cod_Caja = "CJ-1", .Fecha_caja = hoy, .Tipo_CAja = "Ingreso",
+                       .Tipo_Pago = "Efectivo", .Concepto = "Venta al publico", .De_Para = "ANA", .Nro_Pedido = "PE-123456",
+                       .Total_Caja = 1.5, .Id_Usu = "1"})
+               End Sub)
+        ' The café's own key in place of the default, as VeldeBex.exe.config would set it.
+        Dim ajustes As Configuration.ApplicationSettingsBase = GetType(VeldeBex.Frm_Principal).Assembly.GetType("VeldeBex.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        ajustes("Clave_Eliminar") = "Otra"
+        Try
+            Using pedidos As New VeldeBex.Frm_ver_Pedidos
+                Ui.Run(Sub() pedidos.Show())
+                Dim lista = Ui.Find(Of ListView)(pedidos, "Lsv_Pedidos")
+                lista.Items(0).Selected = True
+                Assert.Equal({"Clave Incorrecta"}, Borrar(pedidos, "MCB"))
+                Assert.Equal({"El registro se elimino de la base de datos"}, Borrar(pedidos, "Otra"))
+                Assert.Equal(0, lista.Items.Count)
+            End Using
+            Using movimiento As New VeldeBex.Frm_Ver_Movimiento
+                Ui.Run(Sub() movimiento.Show())
+                Assert.Equal({"Clave Incorrecta"}, Borrar(movimiento, "MCB"))
+                Assert.Equal({"El movimiento de Caja fue Eliminado"}, Borrar(movimiento, "Otra"))
+                ' Only the grid's row for a new entry is left.
+                Assert.True(Ui.Find(Of DataGridView)(movimiento, "dgv_data").Rows.Cast(Of DataGridViewRow).All(Function(r) r.IsNewRow))
+            End Using
+            Assert.Equal(0, New RN_Caja().RN_Leer_Movimiento_Caja_DelDia(hoy).Rows.Count)
+        Finally
+            ajustes.Reload()
+        End Try
+    End Sub
 End Class
